@@ -186,7 +186,7 @@ Partial Public Class Form1
                 ' For example, an Illustration value of Fig1 loads <install
                 ' folder>\Illustrations\Fig1.gif. The column holds the bare name, without folder
                 ' or extension.
-                TechnicianFigureBox.Image = Image.FromFile(strName & "\Illustrations" & "\" + currentillustration + ".gif")
+                TechnicianFigureBox.Image = Image.FromFile(IO.Path.Combine(strName, "Illustrations", currentillustration + ".gif"))
             End If
         Catch
             ' This catches any failure in the block, including a missing file, an unreadable image
@@ -230,7 +230,7 @@ Partial Public Class Form1
                 Dim strName As String
                 strName = IO.Path.GetDirectoryName(strPath)
 
-                GeneralFigureBox.Image = Image.FromFile(strName & "\Illustrations" & "\" + currentillustration + ".gif")
+                GeneralFigureBox.Image = Image.FromFile(IO.Path.Combine(strName, "Illustrations", currentillustration + ".gif"))
             End If
         Catch
             Dim message As String
@@ -271,7 +271,7 @@ Partial Public Class Form1
                 Dim strName As String
                 strName = IO.Path.GetDirectoryName(strPath)
 
-                ExtraFigureBox.Image = Image.FromFile(strName & "\Illustrations" & "\" + currentillustration + ".gif")
+                ExtraFigureBox.Image = Image.FromFile(IO.Path.Combine(strName, "Illustrations", currentillustration + ".gif"))
             End If
         Catch
             Dim message As String
