@@ -1,0 +1,79 @@
+Imports System.Configuration
+Imports System.Reflection
+
+''' <summary>
+''' Drives the program's windows as a user would: answers the modal windows a step opens, raises
+''' the events a mouse raises, and changes the settings file that a start reads.
+''' </summary>
+Friend Module Modal
+    ''' <summary>
+    ''' Runs a step, handing each modal window it opens (message box or dialog), in the order they
+    ''' open, to the next handler; a timer ticks inside their modal loops.
+    ''' </summary>
+    Friend Function Answering(ByVal stepToRun As Action, ByVal ParamArray handlers() As Action(Of Form)) As List(Of Form)
+        Dim seen As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim handled As New List(Of Form)
+        Dim timer As New Timer With {.Interval = 20}
+        AddHandler timer.Tick, Sub()
+                                   Dim opened As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso Not seen.Contains(f))
+                                   If opened Is Nothing Then Return
+                                   seen.Add(opened)
+                                   handled.Add(opened)
+                                   timer.Stop()
+                                   handlers(Math.Min(handled.Count, handlers.Length) - 1)(opened)
+                                   timer.Start()
+                               End Sub
+        timer.Start()
+        Try
+            stepToRun()
+        Finally
+            timer.Dispose()
+        End Try
+        Return handled
+    End Function
+
+    ''' <summary>
+    ''' The text of a message box, as Mono keeps it.
+    ''' </summary>
+    Friend Function MessageText(ByVal box As Form) As String
+        Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+    End Function
+
+    Friend Sub Raise(ByVal target As Control, ByVal onEvent As String)
+        GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
+    End Sub
+
+    Private ReadOnly SettingsFile As String = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
+    Private ReadOnly OriginalSettings As String = IO.File.ReadAllText(SettingsFile)
+    Friend ReadOnly SavedSettingsFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Ham Radio License Complete.exe.config")
+
+    ''' <summary>
+    ''' Starts from the program's own App.config with these key and value pairs changed, as a
+    ''' start after a save would find it.
+    ''' </summary>
+    Friend Sub StartWithSettings(ByVal ParamArray keysAndValues() As String)
+        IO.File.WriteAllText(SettingsFile, OriginalSettings)
+        IO.File.WriteAllText(SavedSettingsFile, OriginalSettings)
+        Dim settings As New Xml.XmlDocument()
+        settings.Load(SettingsFile)
+        For i As Integer = 0 To keysAndValues.Length - 1 Step 2
+            settings.SelectSingleNode("//add[@key='" & keysAndValues(i) & "']").Attributes("value").Value = keysAndValues(i + 1)
+        Next
+        settings.Save(SettingsFile)
+        ConfigurationManager.RefreshSection("appSettings")
+    End Sub
+
+    ''' <summary>
+    ''' Starts from the settings file that the program saved beside its exe.
+    ''' </summary>
+    Friend Sub StartWithSavedSettings()
+        IO.File.Copy(SavedSettingsFile, SettingsFile, True)
+        ConfigurationManager.RefreshSection("appSettings")
+    End Sub
+
+    Friend Function SavedSetting(ByVal key As String) As String
+        Dim settings As New Xml.XmlDocument()
+        settings.Load(SavedSettingsFile)
+        Return settings.SelectSingleNode("//add[@key='" & key & "']").Attributes("value").Value
+    End Function
+End Module
