@@ -44,7 +44,7 @@ Friend Module Modal
     End Sub
 
     Private ReadOnly SettingsFile As String = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
-    Private ReadOnly OriginalSettings As String = IO.File.ReadAllText(SettingsFile)
+    Private ReadOnly OriginalSettings As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ProgramSettings.config"))
     Friend ReadOnly SavedSettingsFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Ham Radio License Complete.exe.config")
 
     ''' <summary>
@@ -60,7 +60,7 @@ Friend Module Modal
             settings.SelectSingleNode("//add[@key='" & keysAndValues(i) & "']").Attributes("value").Value = keysAndValues(i + 1)
         Next
         settings.Save(SettingsFile)
-        ConfigurationManager.RefreshSection("appSettings")
+        Restart()
     End Sub
 
     ''' <summary>
@@ -68,7 +68,15 @@ Friend Module Modal
     ''' </summary>
     Friend Sub StartWithSavedSettings()
         IO.File.Copy(SavedSettingsFile, SettingsFile, True)
-        ConfigurationManager.RefreshSection("appSettings")
+        Restart()
+    End Sub
+
+    ''' <summary>
+    ''' Makes the settings be read anew, as a new start reads them; Mono's RefreshSection does not.
+    ''' </summary>
+    Private Sub Restart()
+        Dim system As Object = GetType(ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        system.GetType().GetField("cfg", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(system, Nothing)
     End Sub
 
     Friend Function SavedSetting(ByVal key As String) As String
