@@ -65,14 +65,16 @@ Namespace Encryption
 
         Public Function Encrypt(ByVal data As Data, ByVal key As Data) As Data
             Algorithm.Key = ValidKey(key)
-            Using transform As ICryptoTransform = Algorithm.CreateEncryptor()
-                Return New Data(transform.TransformFinalBlock(data.Bytes, 0, data.Bytes.Length))
-            End Using
+            Return Transformed(Algorithm.CreateEncryptor(), data)
         End Function
 
         Public Function Decrypt(ByVal data As Data, ByVal key As Data) As Data
             Algorithm.Key = ValidKey(key)
-            Using transform As ICryptoTransform = Algorithm.CreateDecryptor()
+            Return Transformed(Algorithm.CreateDecryptor(), data)
+        End Function
+
+        Private Shared Function Transformed(ByVal transform As ICryptoTransform, ByVal data As Data) As Data
+            Using transform
                 Return New Data(transform.TransformFinalBlock(data.Bytes, 0, data.Bytes.Length))
             End Using
         End Function

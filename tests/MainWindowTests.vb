@@ -3,16 +3,9 @@
 ''' would leave them.
 ''' </summary>
 Public Class MainWindowTests
-    Private Shared Function Started(ByVal ParamArray settings() As String) As Form1
-        Modal.StartWithSettings(settings)
-        Dim main As New Form1()
-        main.Show()
-        Return main
-    End Function
-
     <Fact>
     Public Sub StartUpColoursEachButtonBySavedScore()
-        Dim main As Form1 = Started("T1ATextBox.Text", "95", "T1BTextBox.Text", "80")
+        Dim main As Form1 = Modal.StartedMainWindow("T1ATextBox.Text", "95", "T1BTextBox.Text", "80")
         Assert.Equal("95", main.T1ATextBox.Text)
         Assert.Equal(Color.LightGreen, main.T1AButton.BackColor)
         Assert.Equal(Color.LightPink, main.T1BButton.BackColor)
@@ -26,7 +19,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub ChoosingGeneralShowsOnlyItsButtons()
-        Dim main As Form1 = Started()
+        Dim main As Form1 = Modal.StartedMainWindow()
         main.MenuItem19.PerformClick()
         Assert.True(main.G1AButton.Visible)
         Assert.True(main.G0BTextBox.Visible)
@@ -40,7 +33,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub ASizeItemSetsTheSizeAndTicksOnlyItself()
-        Dim main As Form1 = Started("MenuItem33.Checked", "True")
+        Dim main As Form1 = Modal.StartedMainWindow("MenuItem33.Checked", "True")
         Assert.True(main.MenuItem33.Checked)
         main.MenuItem5.PerformClick()
         Assert.Equal(11.0F, main.QuestionTextBox.Font.Size)
@@ -54,7 +47,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub ClearGradesEmptiesTheClassOnlyWhenAnsweredYes()
-        Dim main As Form1 = Started("T1ATextBox.Text", "95", "G1ATextBox.Text", "80")
+        Dim main As Form1 = Modal.StartedMainWindow("T1ATextBox.Text", "95", "G1ATextBox.Text", "80")
         Modal.Answering(Sub() main.MenuItem4.PerformClick(), Sub(box) box.DialogResult = DialogResult.No)
         Assert.Equal("95", main.T1ATextBox.Text)
         Modal.Answering(Sub() main.MenuItem4.PerformClick(), Sub(box) box.DialogResult = DialogResult.Yes)
@@ -66,7 +59,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub ReturnToGradesAbandonsTheTestAndSavesTheSettings()
-        Dim main As Form1 = Started("T1ATextBox.Text", "95", "T2ATextBox.Text", "80")
+        Dim main As Form1 = Modal.StartedMainWindow("T1ATextBox.Text", "95", "T2ATextBox.Text", "80")
         main.T1AButton.PerformClick()
         main.TechnicianAnswerAButton.PerformClick()
         Assert.Equal("100", main.T1ATextBox.Text)
@@ -108,7 +101,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub HoveringASubElementButtonNamesItAndLeavingRestoresIt()
-        Dim main As Form1 = Started("T1ATextBox.Text", "95")
+        Dim main As Form1 = Modal.StartedMainWindow("T1ATextBox.Text", "95")
         Modal.Raise(main.T1AButton, "OnMouseHover")
         Assert.Equal(Color.Yellow, main.T1AButton.BackColor)
         Assert.Equal("Ham Radio License Complete - Technician Section - Sub-Element  T1A", main.Text)
@@ -120,7 +113,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub HelpItemsOpenTheirWindows()
-        Dim main As Form1 = Started()
+        Dim main As Form1 = Modal.StartedMainWindow()
         Dim titles As New Dictionary(Of MenuItem, String) From {
             {main.MenuItem20, "Question Pool Schedule"},
             {main.MenuItem31, "End User License Agreement"},

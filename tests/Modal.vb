@@ -64,6 +64,16 @@ Friend Module Modal
     End Sub
 
     ''' <summary>
+    ''' The main window, started as the program starts it, on these changed settings.
+    ''' </summary>
+    Friend Function StartedMainWindow(ByVal ParamArray keysAndValues() As String) As Form1
+        StartWithSettings(keysAndValues)
+        Dim main As New Form1()
+        main.Show()
+        Return main
+    End Function
+
+    ''' <summary>
     ''' Starts from the settings file that the program saved beside its exe.
     ''' </summary>
     Friend Sub StartWithSavedSettings()

@@ -3,16 +3,9 @@
 ''' the first with CFR text, the third with a figure), G1A01-03 (A, B, D), E1A01-03 (B, C, A).
 ''' </summary>
 Public Class QuestionTests
-    Private Shared Function Started() As Form1
-        Modal.StartWithSettings()
-        Dim main As New Form1()
-        main.Show()
-        Return main
-    End Function
-
     <Fact>
     Public Sub ASubElementButtonLoadsItsQuestions()
-        Dim main As Form1 = Started()
+        Dim main As Form1 = Modal.StartedMainWindow()
         main.T1AButton.PerformClick()
         Assert.Equal(New Integer() {1, 2, 3}, main.DataSet11.Tables("Table1").Rows.Cast(Of DataRow).Select(Function(row) CInt(row("ID"))))
         Assert.Equal("T1A01    Question 1 of 3", main.LabelQuestionCounter.Text)
@@ -44,7 +37,7 @@ Public Class QuestionTests
     <InlineData(2, "E1A", "Extra", "C", "B")>
     <InlineData(2, "E1A", "Extra", "D", "B")>
     Public Sub AnAnswerIsCountedAndTheNextQuestionFollows(ByVal classIndex As Integer, ByVal subElement As String, ByVal testClass As String, ByVal letter As String, ByVal rightLetter As String)
-        Dim main As Form1 = Started()
+        Dim main As Form1 = Modal.StartedMainWindow()
         main.Menu.MenuItems(1).MenuItems(classIndex).PerformClick()
         DirectCast(main.Controls(subElement & "Button"), Button).PerformClick()
         Dim answer As Button = DirectCast(main.Controls(testClass & "Answer" & letter & "Button"), Button)
@@ -65,7 +58,7 @@ Public Class QuestionTests
 
     <Fact>
     Public Sub AfterTheLastQuestionTheGradesReturnColouredByTheScore()
-        Dim main As Form1 = Started()
+        Dim main As Form1 = Modal.StartedMainWindow()
         main.T1AButton.PerformClick()
         Modal.Answering(Sub()
                             main.TechnicianAnswerAButton.PerformClick()
@@ -85,7 +78,7 @@ Public Class QuestionTests
 
     <Fact>
     Public Sub TheCfrTextAndTheFigureOpenOverTheWindowAndBackToQuestionReturns()
-        Dim main As Form1 = Started()
+        Dim main As Form1 = Modal.StartedMainWindow()
         Dim wholeWindow As Size = Screen.PrimaryScreen.WorkingArea.Size
         main.T1AButton.PerformClick()
         Modal.Raise(main.TechnicianCFRTextBox, "OnClick")
