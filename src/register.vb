@@ -86,6 +86,7 @@ Public Class register
         MyReg.SetValue("LOCALPATH", trial.EncryptU(userId.Substring(0, 16)))
         MyReg.SetValue("CompID", trial.EncryptU(MotherBoardID.GetMotherBoardID.Trim))
         MyReg.Close()
+        trial.Dispose()
         MessageBox.Show("The software has been activated. Start the program again to use it.", "Activation")
         Application.Exit()
     End Sub
