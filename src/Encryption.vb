@@ -98,17 +98,15 @@ Namespace Encryption
     End Class
 
     ''' <summary>
-    ''' The hash that Form2 keeps ready; the provider names the algorithm.
+    ''' The hash that Form2 keeps ready; the provider names the algorithm. Nothing hashes with it
+    ''' yet, so it holds no algorithm object.
     ''' </summary>
     Public Class Hash
         Public Enum Provider
             SHA512
         End Enum
 
-        Private ReadOnly Algorithm As HashAlgorithm
-
         Public Sub New(ByVal provider As Provider)
-            Algorithm = SHA512.Create()
         End Sub
     End Class
 
