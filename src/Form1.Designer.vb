@@ -2892,6 +2892,7 @@ Partial Class Form1
         'Form1
         '
         Me.ClientSize = New System.Drawing.Size(1024, 768)
+        Me.Controls.Add(Me.BackToQuestionButton)
         Me.Controls.Add(Me.E0Label)
         Me.Controls.Add(Me.E1AButton)
         Me.Controls.Add(Me.E1BButton)
@@ -3099,7 +3100,6 @@ Partial Class Form1
         Me.Controls.Add(Me.G5CTextBox)
         Me.Controls.Add(Me.G6ATextBox)
         Me.Controls.Add(Me.G6BTextBox)
-        Me.Controls.Add(Me.BackToQuestionButton)
         Me.Controls.Add(Me.G6CTextBox)
         Me.Controls.Add(Me.G7ATextBox)
         Me.Controls.Add(Me.G7BTextBox)

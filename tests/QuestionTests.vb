@@ -85,6 +85,7 @@ Public Class QuestionTests
         Assert.Equal(wholeWindow, main.TechnicianCFRTextBox.Size)
         Assert.False(main.QuestionTextBox.Visible)
         Assert.True(main.BackToQuestionButton.Visible)
+        Assert.Same(main.BackToQuestionButton, main.GetChildAtPoint(Center(main.BackToQuestionButton)))
         main.BackToQuestionButton.PerformClick()
         Assert.True(main.QuestionTextBox.Visible)
         Assert.False(main.BackToQuestionButton.Visible)
@@ -100,6 +101,7 @@ Public Class QuestionTests
         Modal.Raise(main.TechnicianFigureBox, "OnClick")
         Assert.Equal(wholeWindow, main.TechnicianFigureBox.Size)
         Assert.False(main.QuestionTextBox.Visible)
+        Assert.Same(main.BackToQuestionButton, main.GetChildAtPoint(Center(main.BackToQuestionButton)))
         main.BackToQuestionButton.PerformClick()
         Assert.True(main.QuestionTextBox.Visible)
         Assert.True(main.TechnicianFigureBox.Visible)
@@ -107,4 +109,8 @@ Public Class QuestionTests
         Assert.Equal("T1A03    Question 3 of 3", main.LabelQuestionCounter.Text)
         main.Close()
     End Sub
+
+    Private Shared Function Center(ByVal target As Control) As Point
+        Return New Point(target.Left + target.Width \ 2, target.Top + target.Height \ 2)
+    End Function
 End Class
