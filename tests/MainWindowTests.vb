@@ -125,6 +125,24 @@ Public Class MainWindowTests
         main.Close()
     End Sub
 
+    <Fact>
+    Public Sub Part97RulesHandsTheCfrFileToTheBrowserAndWarnsWhenItIsMissing()
+        Dim main As Form1 = Modal.StartedMainWindow()
+        Dim cfr As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CFR")
+        Dim boxes As List(Of Form)
+        IO.Directory.Move(cfr, cfr & ".away")
+        Try
+            boxes = Modal.Answering(Sub() main.MenuItem15.PerformClick(), Sub(box) box.Close())
+        Finally
+            IO.Directory.Move(cfr & ".away", cfr)
+        End Try
+        Assert.Equal("Warning", boxes.Single().Text)
+        Dim opened As String() = Modal.BrowserOpened(Sub() boxes = Modal.Answering(Sub() main.MenuItem15.PerformClick(), Sub(box) box.Close()))
+        Assert.Empty(boxes)
+        Assert.Equal(New String() {IO.Path.Combine(cfr, "title_47.htm")}, opened)
+        main.Close()
+    End Sub
+
     <Theory>
     <InlineData(7, 10, "70")>
     <InlineData(2, 3, "67")>

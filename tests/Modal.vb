@@ -39,6 +39,23 @@ Friend Module Modal
         Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
     End Function
 
+    ''' <summary>
+    ''' Runs a step with BROWSER pointed at a script that records what it is handed, and gives
+    ''' what the browser was handed, once it has been (ten seconds at the most).
+    ''' </summary>
+    Friend Function BrowserOpened(ByVal stepToRun As Action) As String()
+        Dim record As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(record & ".sh", "#!/bin/sh" & vbLf & "echo ""$1"" >> " & record & vbLf)
+        Shell("chmod +x " & record & ".sh", AppWinStyle.Hide, True)
+        Environment.SetEnvironmentVariable("BROWSER", record & ".sh")
+        stepToRun()
+        Dim deadline As Date = Date.Now.AddSeconds(10)
+        Do While New IO.FileInfo(record).Length = 0 AndAlso Date.Now < deadline
+            Threading.Thread.Sleep(50)
+        Loop
+        Return IO.File.ReadAllLines(record)
+    End Function
+
     Friend Sub Raise(ByVal target As Control, ByVal onEvent As String)
         GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
     End Sub

@@ -99,6 +99,16 @@ Public Class TrialTests
     End Sub
 
     <Fact>
+    Public Sub PurchaseHandsTheStoreAddressToTheBrowser()
+        StoreStartDate(0)
+        Dim trial As New Form2()
+        trial.Show()
+        Assert.Equal(New String() {trial.BuyNowURL}, Modal.BrowserOpened(Sub() trial.buybutton.PerformClick()))
+        Assert.True(trial.Visible)
+        trial.Close()
+    End Sub
+
+    <Fact>
     Public Sub TheAboutPictureOpensAbout()
         StoreStartDate(0)
         Dim trial As New Form2()
