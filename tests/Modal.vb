@@ -45,9 +45,10 @@ Friend Module Modal
     ''' </summary>
     Friend Function BrowserOpened(ByVal stepToRun As Action) As String()
         Dim record As String = IO.Path.GetTempFileName()
-        IO.File.WriteAllText(record & ".sh", "#!/bin/sh" & vbLf & "echo ""$1"" >> " & record & vbLf)
-        Shell("chmod +x " & record & ".sh", AppWinStyle.Hide, True)
-        Environment.SetEnvironmentVariable("BROWSER", record & ".sh")
+        Dim browser As String = record & ".sh"
+        IO.File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" >> " & record & vbLf)
+        Shell("chmod +x " & browser, AppWinStyle.Hide, True)
+        Environment.SetEnvironmentVariable("BROWSER", browser)
         stepToRun()
         Dim deadline As Date = Date.Now.AddSeconds(10)
         Do While New IO.FileInfo(record).Length = 0 AndAlso Date.Now < deadline
