@@ -301,9 +301,8 @@ Partial Public Class Form1
         Dim strDir As String
         Dim objFileInfo As System.IO.FileInfo
         Dim xmlDoc As XmlDocument
-        ' Any exception from here to End Try is dropped with no message. The view, title, button
-        ' and menu changes made above are not undone when saving fails, so the screen can show a
-        ' state that was never written to the file.
+        ' Any exception from here to End Try ends in a warning that the settings were not saved.
+        ' The view, title, button and menu changes made above are not undone when saving fails.
         Try
             objAssembly = System.Reflection.Assembly.GetExecutingAssembly
             strPath = objAssembly.Location
@@ -318,12 +317,12 @@ Partial Public Class Form1
             objFileInfo = New System.IO.FileInfo(strDir & "\" & "Ham Radio License Complete.exe.config")
             xmlDoc = New XmlDocument
             ' Load throws if the file is missing or is not well-formed XML. The Catch below then
-            ' drops the error, and no settings are written.
+            ' warns the user, and no settings are written.
             xmlDoc.Load(objFileInfo.FullName)
             Dim Node As XmlNode
             ' The string indexer returns the first child element with that name, or Nothing. If
-            ' either configuration or appSettings is missing, the For Each throws and the save is
-            ' dropped by the Catch. Only entries already in the file are updated and no new add
+            ' either configuration or appSettings is missing, the For Each throws and the Catch
+            ' warns that nothing was saved. Only entries already in the file are updated and no new add
             ' elements are created, so a setting whose key is not in the file is never saved.
             For Each Node In xmlDoc("configuration")("appSettings")
                 ' Node.Name is the element name, so the Select chooses by element type and not by
@@ -750,10 +749,11 @@ Partial Public Class Form1
             Next
             ' Save is reached only when loading and every node update succeeded, so an error
             ' earlier leaves the file on disk as it was. Save writes next to the executable. If
-            ' that folder cannot be written to, the exception is dropped by the Catch and the new
-            ' scores stay only in memory.
+            ' that folder cannot be written to, the Catch warns the user and the new scores stay
+            ' only in memory.
             xmlDoc.Save(objFileInfo.FullName)
-        Catch
+        Catch ex As Exception
+            MessageBox.Show("   The program could not save the grades and settings." & Chr(13) & Chr(10) & ex.Message, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
         ' This second call runs whether the save succeeded or not, because the Catch above lets
         ' execution continue here.

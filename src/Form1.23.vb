@@ -25,12 +25,12 @@ Partial Public Class Form1
             i = System.IO.Path.GetDirectoryName(ApplicationPath)
 
             ' The file name is fixed in the code. If the executable is renamed, this path no
-            ' longer matches, Load throws, and the empty Catch means the program exits without
-            ' saving anything.
+            ' longer matches, Load throws, and the Catch warns that nothing was saved before the
+            ' program exits.
             Dim f As New System.IO.FileInfo(i & "\Ham Radio License Complete.exe.config")
             Dim x As New Xml.XmlDocument
-            ' A missing or badly formed config file makes Load throw. The Catch swallows it, so
-            ' the user gets no message and the settings from this session are lost.
+            ' A missing or badly formed config file makes Load throw. The Catch then warns the
+            ' user that the settings from this session are lost.
             x.Load(f.FullName)
 
             Dim n As Xml.XmlNode
@@ -467,12 +467,12 @@ Partial Public Class Form1
             Next
             ' Reached only if the whole loop ran without an exception, so the file is either
             ' rewritten completely or left untouched. Save rewrites the whole document and can
-            ' throw if the folder of the executable is not writable. That error is also swallowed
-            ' by the Catch below. Only the file on disk changes: any appSettings that
+            ' throw if the folder of the executable is not writable. That error also ends in the
+            ' warning of the Catch below. Only the file on disk changes: any appSettings that
             ' ConfigurationManager already loaded in this process keep their old values.
             x.Save(f.FullName)
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show("   The program could not save the grades and settings." & Chr(13) & Chr(10) & ex.Message, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
         ' This runs outside the Try, so the counter is cleared whether or not the settings were
         ' saved.

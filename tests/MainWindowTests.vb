@@ -70,6 +70,10 @@ Public Class MainWindowTests
         Assert.Equal("", Modal.SavedSetting("T1ATextBox.Text"))
         Assert.Equal("80", Modal.SavedSetting("T2ATextBox.Text"))
         Assert.Equal("True", Modal.SavedSetting("MenuItem8.Checked"))
+        IO.File.Delete(Modal.SavedSettingsFile)
+        main.T1AButton.PerformClick()
+        Dim boxes = Modal.Answering(Sub() main.MenuItem6.PerformClick(), Sub(box) box.Close())
+        Assert.Contains("could not save the grades and settings", Modal.MessageText(boxes.Single()))
         main.Close()
     End Sub
 
@@ -97,6 +101,13 @@ Public Class MainWindowTests
         Assert.True(restarted.MenuItem11.Checked)
         Assert.Equal(10.0F, restarted.QuestionTextBox.Font.Size)
         restarted.Close()
+        IO.File.Delete(Modal.SavedSettingsFile)
+        Dim boxes As List(Of Form) = Nothing
+        Dim again As New Form2()
+        again.Show()
+        Modal.Answering(Sub() again.unregbutton.PerformClick(),
+            Sub(window) boxes = Modal.Answering(Sub() DirectCast(window, Form1).MenuItem12.PerformClick(), Sub(box) box.Close()))
+        Assert.Contains("could not save the grades and settings", Modal.MessageText(boxes.Single()))
     End Sub
 
     <Fact>
