@@ -594,6 +594,8 @@ Partial Public Class Form1
         Textbox1.Size = New Size(480, 250)
         ' The dialog is modal, so the main form waits until it is closed.
         AboutHRLC.ShowDialog()
+        AboutHRLC.Dispose()
+        Textbox1.Font.Dispose()
     End Sub
 
     ''' <summary>
@@ -630,6 +632,8 @@ Partial Public Class Form1
             CType(0, Byte))
         Textbox1.Size = New Size(480, 260)
         AboutHRLC.ShowDialog()
+        AboutHRLC.Dispose()
+        Textbox1.Font.Dispose()
 
 
     End Sub
