@@ -139,8 +139,8 @@ Partial Public Class Form1
         Try
             TotalAnswers += 1
             ' The comparison and the counter updates match the Technician handler. Both handlers
-            ' share CorrectAnswers, WrongAnswers and TotalAnswers, so rates mix answers from both
-            ' levels.
+            ' share CorrectAnswers, WrongAnswers and TotalAnswers. ClearQuestionCounter zeroes them
+            ' when a test ends or is abandoned, so they hold only the current sub-element's answers.
             If BindingContext(DataSet11, "Table1.Answer").Current = "C" Then 'correct answer 
                 CorrectAnswers += 1
                 TextBoxCorrectAnswers.Text = CorrectAnswers
