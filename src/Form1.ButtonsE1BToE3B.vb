@@ -98,9 +98,7 @@ Partial Public Class Form1
                 E1CButton.BackColor = Color.Yellow
             End If
 
-            Dim s As String
-            s = E1CButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + s
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + E1CButton.Text
         Catch
         End Try
 
@@ -175,9 +173,7 @@ Partial Public Class Form1
                 E1DButton.BackColor = Color.Yellow
             End If
 
-            Dim s As String
-            s = E1DButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + s
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + E1DButton.Text
         Catch
         End Try
 
@@ -252,9 +248,7 @@ Partial Public Class Form1
                 E1EButton.BackColor = Color.Yellow
             End If
 
-            Dim s As String
-            s = E1EButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + s
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + E1EButton.Text
         Catch
         End Try
 
@@ -328,9 +322,7 @@ Partial Public Class Form1
                 E1FButton.BackColor = Color.Yellow
             End If
 
-            Dim s As String
-            s = E1FButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + s
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + E1FButton.Text
         Catch
         End Try
 
@@ -404,9 +396,7 @@ Partial Public Class Form1
                 E2AButton.BackColor = Color.Yellow
             End If
 
-            Dim s As String
-            s = E2AButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + s
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + E2AButton.Text
         Catch
         End Try
 
@@ -480,9 +470,7 @@ Partial Public Class Form1
                 E2BButton.BackColor = Color.Yellow
             End If
 
-            Dim s As String
-            s = E2BButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + s
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + E2BButton.Text
         Catch
         End Try
 
@@ -556,9 +544,7 @@ Partial Public Class Form1
                 E2CButton.BackColor = Color.Yellow
             End If
 
-            Dim s As String
-            s = E2CButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + s
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + E2CButton.Text
         Catch
         End Try
 
@@ -632,9 +618,7 @@ Partial Public Class Form1
                 E2DButton.BackColor = Color.Yellow
             End If
 
-            Dim s As String
-            s = E2DButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + s
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + E2DButton.Text
         Catch
         End Try
 
@@ -709,9 +693,7 @@ Partial Public Class Form1
                 E2EButton.BackColor = Color.Yellow
             End If
 
-            Dim s As String
-            s = E2EButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + s
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + E2EButton.Text
         Catch
         End Try
 
@@ -787,9 +769,7 @@ Partial Public Class Form1
                 E3AButton.BackColor = Color.Yellow
             End If
 
-            Dim s As String
-            s = E3AButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + s
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + E3AButton.Text
         Catch
         End Try
 
@@ -865,9 +845,7 @@ Partial Public Class Form1
                 E3BButton.BackColor = Color.Yellow
             End If
 
-            Dim s As String
-            s = E3BButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + s
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " + E3BButton.Text
         Catch
         End Try
 

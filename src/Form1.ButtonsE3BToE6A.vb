@@ -76,10 +76,9 @@ Partial Public Class Form1
             Else
                 E3CButton.BackColor = Color.Yellow
             End If
-            Dim Instruction2 As String = E3CButton.Text
             ' The button text is joined after two spaces; the MouseLeave handler restores the
             ' title without it.
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Instruction2
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E3CButton.Text
         Catch
         End Try
     End Sub
@@ -131,8 +130,7 @@ Partial Public Class Form1
             Else
                 E4AButton.BackColor = Color.Yellow
             End If
-            Dim Instruction2 As String = E4AButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Instruction2
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E4AButton.Text
         Catch
         End Try
     End Sub
@@ -183,8 +181,7 @@ Partial Public Class Form1
             Else
                 E4BButton.BackColor = Color.Yellow
             End If
-            Dim Instruction2 As String = E4BButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Instruction2
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E4BButton.Text
         Catch
         End Try
     End Sub
@@ -234,8 +231,7 @@ Partial Public Class Form1
             Else
                 E4CButton.BackColor = Color.Yellow
             End If
-            Dim Instruction2 As String = E4CButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Instruction2
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E4CButton.Text
         Catch
         End Try
     End Sub
@@ -285,8 +281,7 @@ Partial Public Class Form1
             Else
                 E4DButton.BackColor = Color.Yellow
             End If
-            Dim Instruction2 As String = E4DButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Instruction2
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E4DButton.Text
         Catch
         End Try
     End Sub
@@ -336,8 +331,7 @@ Partial Public Class Form1
             Else
                 E4EButton.BackColor = Color.Yellow
             End If
-            Dim Instruction2 As String = E4EButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Instruction2
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E4EButton.Text
         Catch
         End Try
     End Sub
@@ -387,8 +381,7 @@ Partial Public Class Form1
             Else
                 E5AButton.BackColor = Color.Yellow
             End If
-            Dim Instruction2 As String = E5AButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Instruction2
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E5AButton.Text
         Catch
         End Try
     End Sub
@@ -438,8 +431,7 @@ Partial Public Class Form1
             Else
                 E5BButton.BackColor = Color.Yellow
             End If
-            Dim Instruction2 As String = E5BButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Instruction2
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E5BButton.Text
         Catch
         End Try
     End Sub
@@ -489,8 +481,7 @@ Partial Public Class Form1
             Else
                 E5CButton.BackColor = Color.Yellow
             End If
-            Dim Instruction2 As String = E5CButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Instruction2
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E5CButton.Text
         Catch
         End Try
     End Sub
@@ -540,8 +531,7 @@ Partial Public Class Form1
             Else
                 E5DButton.BackColor = Color.Yellow
             End If
-            Dim Instruction2 As String = E5DButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Instruction2
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E5DButton.Text
         Catch
         End Try
     End Sub
@@ -592,8 +582,7 @@ Partial Public Class Form1
             Else
                 E6AButton.BackColor = Color.Yellow
             End If
-            Dim Instruction2 As String = E6AButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Instruction2
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E6AButton.Text
         Catch
         End Try
     End Sub

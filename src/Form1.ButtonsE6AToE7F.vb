@@ -78,10 +78,9 @@ Partial Public Class Form1
             End If
             ' The topic name comes from the button's own caption, so relabelling the button also
             ' changes the title.
-            Dim PageName As String = E6BButton.Text
             ' Two spaces come before the topic name. The leave handlers reset the title to the
             ' part before " - Sub-Element".
-            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & PageName
+            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E6BButton.Text
         Catch
         End Try
     End Sub
@@ -130,8 +129,7 @@ Partial Public Class Form1
             Else
                 E6CButton.BackColor = Color.Yellow
             End If
-            Dim PageName As String = E6CButton.Text
-            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & PageName
+            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E6CButton.Text
         Catch
         End Try
     End Sub
@@ -180,8 +178,7 @@ Partial Public Class Form1
             Else
                 E6DButton.BackColor = Color.Yellow
             End If
-            Dim PageName As String = E6DButton.Text
-            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & PageName
+            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E6DButton.Text
         Catch
         End Try
     End Sub
@@ -230,8 +227,7 @@ Partial Public Class Form1
             Else
                 E6EButton.BackColor = Color.Yellow
             End If
-            Dim PageName As String = E6EButton.Text
-            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & PageName
+            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E6EButton.Text
         Catch
         End Try
     End Sub
@@ -280,8 +276,7 @@ Partial Public Class Form1
             Else
                 E6FButton.BackColor = Color.Yellow
             End If
-            Dim PageName As String = E6FButton.Text
-            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & PageName
+            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E6FButton.Text
         Catch
         End Try
     End Sub
@@ -331,8 +326,7 @@ Partial Public Class Form1
             Else
                 E7AButton.BackColor = Color.Yellow
             End If
-            Dim PageName As String = E7AButton.Text
-            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & PageName
+            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7AButton.Text
         Catch
         End Try
     End Sub
@@ -381,8 +375,7 @@ Partial Public Class Form1
             Else
                 E7BButton.BackColor = Color.Yellow
             End If
-            Dim PageName As String = E7BButton.Text
-            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & PageName
+            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7BButton.Text
         Catch
         End Try
     End Sub
@@ -431,8 +424,7 @@ Partial Public Class Form1
             Else
                 E7CButton.BackColor = Color.Yellow
             End If
-            Dim PageName As String = E7CButton.Text
-            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & PageName
+            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7CButton.Text
         Catch
         End Try
     End Sub
@@ -481,8 +473,7 @@ Partial Public Class Form1
             Else
                 E7DButton.BackColor = Color.Yellow
             End If
-            Dim PageName As String = E7DButton.Text
-            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & PageName
+            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7DButton.Text
         Catch
         End Try
     End Sub
@@ -531,8 +522,7 @@ Partial Public Class Form1
             Else
                 E7EButton.BackColor = Color.Yellow
             End If
-            Dim PageName As String = E7EButton.Text
-            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & PageName
+            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7EButton.Text
         Catch
         End Try
     End Sub
@@ -581,8 +571,7 @@ Partial Public Class Form1
             Else
                 E7FButton.BackColor = Color.Yellow
             End If
-            Dim PageName As String = E7FButton.Text
-            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & PageName
+            Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7FButton.Text
         Catch
         End Try
     End Sub

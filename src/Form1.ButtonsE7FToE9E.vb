@@ -74,10 +74,8 @@ Partial Public Class Form1
             Else
                 E7GButton.BackColor = Color.Yellow
             End If
-            Dim E7GButtonName As String
-            E7GButtonName = E7GButton.Text
             ' There are two spaces between "Sub-Element" and the button text.
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E7GButtonName
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E7GButton.Text
         Catch
         End Try
     End Sub
@@ -125,9 +123,7 @@ Partial Public Class Form1
             Else
                 E7HButton.BackColor = Color.Yellow
             End If
-            Dim E7HButtonName As String
-            E7HButtonName = E7HButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E7HButtonName
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E7HButton.Text
         Catch
         End Try
     End Sub
@@ -173,9 +169,7 @@ Partial Public Class Form1
             Else
                 E8AButton.BackColor = Color.Yellow
             End If
-            Dim E8AButtonName As String
-            E8AButtonName = E8AButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8AButtonName
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8AButton.Text
         Catch
         End Try
     End Sub
@@ -221,9 +215,7 @@ Partial Public Class Form1
             Else
                 E8BButton.BackColor = Color.Yellow
             End If
-            Dim E8BButtonName As String
-            E8BButtonName = E8BButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8BButtonName
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8BButton.Text
         Catch
         End Try
     End Sub
@@ -268,9 +260,7 @@ Partial Public Class Form1
             Else
                 E8CButton.BackColor = Color.Yellow
             End If
-            Dim E8CButtonName As String
-            E8CButtonName = E8CButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8CButtonName
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8CButton.Text
         Catch
         End Try
     End Sub
@@ -315,9 +305,7 @@ Partial Public Class Form1
             Else
                 E8DButton.BackColor = Color.Yellow
             End If
-            Dim E8DButtonName As String
-            E8DButtonName = E8DButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8DButtonName
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8DButton.Text
         Catch
         End Try
     End Sub
@@ -362,9 +350,7 @@ Partial Public Class Form1
             Else
                 E9AButton.BackColor = Color.Yellow
             End If
-            Dim E9AButtonName As String
-            E9AButtonName = E9AButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9AButtonName
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9AButton.Text
         Catch
         End Try
     End Sub
@@ -409,9 +395,7 @@ Partial Public Class Form1
             Else
                 E9BButton.BackColor = Color.Yellow
             End If
-            Dim E9BButtonName As String
-            E9BButtonName = E9BButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9BButtonName
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9BButton.Text
         Catch
         End Try
     End Sub
@@ -456,9 +440,7 @@ Partial Public Class Form1
             Else
                 E9CButton.BackColor = Color.Yellow
             End If
-            Dim E9CButtonName As String
-            E9CButtonName = E9CButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9CButtonName
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9CButton.Text
         Catch
         End Try
     End Sub
@@ -503,9 +485,7 @@ Partial Public Class Form1
             Else
                 E9DButton.BackColor = Color.Yellow
             End If
-            Dim E9DButtonName As String
-            E9DButtonName = E9DButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9DButtonName
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9DButton.Text
         Catch
         End Try
     End Sub
@@ -555,9 +535,7 @@ Partial Public Class Form1
             Else
                 E9EButton.BackColor = Color.Yellow
             End If
-            Dim E9EButtonName As String
-            E9EButtonName = E9EButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9EButtonName
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9EButton.Text
         Catch
         End Try
     End Sub

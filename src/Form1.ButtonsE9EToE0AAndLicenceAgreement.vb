@@ -125,11 +125,9 @@ Partial Public Class Form1
             End If
 
             '**** Below Sets the Form Caption to include the Selected Sub Element
-            Dim SubElementNumber As String
-            SubElementNumber = E9FButton.Text
             ' The button text is used as the sub-element number, so renaming the button changes
             ' the caption too.
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & SubElementNumber
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9FButton.Text
 
         Catch
             ' Handle unknown errors.
@@ -220,9 +218,7 @@ Partial Public Class Form1
             End If
 
             '**** Below Sets the Form Caption to include the Selected Sub Element
-            Dim SubElementNumber As String
-            SubElementNumber = E9GButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & SubElementNumber
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9GButton.Text
 
         Catch
             ' Handle unknown errors.
@@ -310,9 +306,7 @@ Partial Public Class Form1
             End If
 
             '**** Below Sets the Form Caption to include the Selected Sub Element
-            Dim SubElementNumber As String
-            SubElementNumber = E9HButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & SubElementNumber
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9HButton.Text
 
         Catch
             ' Handle unknown errors.
@@ -404,9 +398,7 @@ Partial Public Class Form1
             End If
 
             '**** Below Sets the Form Caption to include the Selected Sub Element
-            Dim SubElementNumber As String
-            SubElementNumber = E0AButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & SubElementNumber
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E0AButton.Text
 
         Catch
             ' Handle unknown errors.

@@ -69,9 +69,8 @@ Partial Public Class Form1
             If Not Me.G2EButton.BackColor.Equals(Color.Yellow) Then
                 Me.G2EButton.BackColor = Color.Yellow
             End If
-            Dim peolTemp As String = G2EButton.Text
             ' The two spaces before the caption are part of the title text.
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + peolTemp
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G2EButton.Text
         Catch
         End Try
     End Sub
@@ -124,8 +123,7 @@ Partial Public Class Form1
             If Not Me.G2FButton.BackColor.Equals(Color.Yellow) Then
                 Me.G2FButton.BackColor = Color.Yellow
             End If
-            Dim peolTemp As String = G2FButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + peolTemp
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G2FButton.Text
         Catch
         End Try
     End Sub
@@ -177,8 +175,7 @@ Partial Public Class Form1
             If Not Me.G3AButton.BackColor.Equals(Color.Yellow) Then
                 Me.G3AButton.BackColor = Color.Yellow
             End If
-            Dim peolTemp As String = G3AButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + peolTemp
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G3AButton.Text
         Catch
         End Try
     End Sub
@@ -230,8 +227,7 @@ Partial Public Class Form1
             If Not Me.G3BButton.BackColor.Equals(Color.Yellow) Then
                 Me.G3BButton.BackColor = Color.Yellow
             End If
-            Dim peolTemp As String = G3BButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + peolTemp
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G3BButton.Text
         Catch
         End Try
     End Sub
@@ -283,8 +279,7 @@ Partial Public Class Form1
             If Not Me.G3CButton.BackColor.Equals(Color.Yellow) Then
                 Me.G3CButton.BackColor = Color.Yellow
             End If
-            Dim peolTemp As String = G3CButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + peolTemp
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G3CButton.Text
         Catch
         End Try
     End Sub
@@ -336,8 +331,7 @@ Partial Public Class Form1
             If Not Me.G4AButton.BackColor.Equals(Color.Yellow) Then
                 Me.G4AButton.BackColor = Color.Yellow
             End If
-            Dim peolTemp As String = G4AButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + peolTemp
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G4AButton.Text
         Catch
         End Try
     End Sub
@@ -389,8 +383,7 @@ Partial Public Class Form1
             If Not Me.G4BButton.BackColor.Equals(Color.Yellow) Then
                 Me.G4BButton.BackColor = Color.Yellow
             End If
-            Dim peolTemp As String = G4BButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + peolTemp
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G4BButton.Text
         Catch
         End Try
     End Sub
@@ -442,8 +435,7 @@ Partial Public Class Form1
             If Not Me.G4CButton.BackColor.Equals(Color.Yellow) Then
                 Me.G4CButton.BackColor = Color.Yellow
             End If
-            Dim peolTemp As String = G4CButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + peolTemp
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G4CButton.Text
         Catch
         End Try
     End Sub
@@ -495,8 +487,7 @@ Partial Public Class Form1
             If Not Me.G4DButton.BackColor.Equals(Color.Yellow) Then
                 Me.G4DButton.BackColor = Color.Yellow
             End If
-            Dim peolTemp As String = G4DButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + peolTemp
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G4DButton.Text
         Catch
         End Try
     End Sub
@@ -548,8 +539,7 @@ Partial Public Class Form1
             If Not Me.G4EButton.BackColor.Equals(Color.Yellow) Then
                 Me.G4EButton.BackColor = Color.Yellow
             End If
-            Dim peolTemp As String = G4EButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + peolTemp
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G4EButton.Text
         Catch
         End Try
     End Sub
@@ -602,8 +592,7 @@ Partial Public Class Form1
             If Not Me.G5AButton.BackColor.Equals(Color.Yellow) Then
                 Me.G5AButton.BackColor = Color.Yellow
             End If
-            Dim peolTemp As String = G5AButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + peolTemp
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G5AButton.Text
         Catch
         End Try
     End Sub

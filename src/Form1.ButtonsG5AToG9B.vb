@@ -59,9 +59,8 @@ Partial Public Class Form1
             ' Hover always shows yellow whatever the score. MouseLeave restores the score colour
             ' afterwards.
             If Not G5BButton.BackColor.Equals(Color.Yellow) Then G5BButton.BackColor = Color.Yellow
-            Dim TestString As String = G5BButton.Text
             ' The two spaces before the button text are part of the title.
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + TestString
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G5BButton.Text
 
         Catch
         End Try
@@ -110,8 +109,7 @@ Partial Public Class Form1
     Private Sub G5CButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles G5CButton.MouseHover
         Try
             If Not G5CButton.BackColor.Equals(Color.Yellow) Then G5CButton.BackColor = Color.Yellow
-            Dim TestString As String = G5CButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + TestString
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G5CButton.Text
         Catch
         End Try
 
@@ -160,8 +158,7 @@ Partial Public Class Form1
     Private Sub G6AButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles G6AButton.MouseHover
         Try
             If Not G6AButton.BackColor.Equals(Color.Yellow) Then G6AButton.BackColor = Color.Yellow
-            Dim TestString As String = G6AButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + TestString
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G6AButton.Text
 
         Catch
         End Try
@@ -211,8 +208,7 @@ Partial Public Class Form1
     Private Sub G6BButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles G6BButton.MouseHover
         Try
             If Not G6BButton.BackColor.Equals(Color.Yellow) Then G6BButton.BackColor = Color.Yellow
-            Dim TestString As String = G6BButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + TestString
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G6BButton.Text
         Catch
         End Try
     End Sub
@@ -260,8 +256,7 @@ Partial Public Class Form1
     Private Sub G6CButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles G6CButton.MouseHover
         Try
             If Not G6CButton.BackColor.Equals(Color.Yellow) Then G6CButton.BackColor = Color.Yellow
-            Dim TestString As String = G6CButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + TestString
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G6CButton.Text
         Catch
         End Try
 
@@ -310,8 +305,7 @@ Partial Public Class Form1
     Private Sub G7AButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles G7AButton.MouseHover
         Try
             If Not G7AButton.BackColor.Equals(Color.Yellow) Then G7AButton.BackColor = Color.Yellow
-            Dim TestString As String = G7AButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + TestString
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G7AButton.Text
 
         Catch
         End Try
@@ -361,8 +355,7 @@ Partial Public Class Form1
     Private Sub G7BButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles G7BButton.MouseHover
         Try
             If Not G7BButton.BackColor.Equals(Color.Yellow) Then G7BButton.BackColor = Color.Yellow
-            Dim TestString As String = G7BButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + TestString
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G7BButton.Text
 
         Catch
         End Try
@@ -412,8 +405,7 @@ Partial Public Class Form1
     Private Sub G8AButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles G8AButton.MouseHover
         Try
             If Not G8AButton.BackColor.Equals(Color.Yellow) Then G8AButton.BackColor = Color.Yellow
-            Dim TestString As String = G8AButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + TestString
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G8AButton.Text
 
         Catch
         End Try
@@ -463,8 +455,7 @@ Partial Public Class Form1
     Private Sub G8BButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles G8BButton.MouseHover
         Try
             If Not G8BButton.BackColor.Equals(Color.Yellow) Then G8BButton.BackColor = Color.Yellow
-            Dim TestString As String = G8BButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + TestString
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G8BButton.Text
 
         Catch
         End Try
@@ -514,8 +505,7 @@ Partial Public Class Form1
     Private Sub G9AButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles G9AButton.MouseHover
         Try
             If Not G9AButton.BackColor.Equals(Color.Yellow) Then G9AButton.BackColor = Color.Yellow
-            Dim TestString As String = G9AButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + TestString
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G9AButton.Text
         Catch
         End Try
 
@@ -564,8 +554,7 @@ Partial Public Class Form1
     Private Sub G9BButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles G9BButton.MouseHover
         Try
             If Not G9BButton.BackColor.Equals(Color.Yellow) Then G9BButton.BackColor = Color.Yellow
-            Dim TestString As String = G9BButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + TestString
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " + G9BButton.Text
 
         Catch
         End Try

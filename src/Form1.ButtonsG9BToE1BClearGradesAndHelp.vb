@@ -69,8 +69,7 @@ Partial Public Class Form1
                 G9CButton.BackColor = Color.Yellow
             End If
 
-            Dim Y As String = G9CButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Y
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G9CButton.Text
 
         Catch
 
@@ -128,8 +127,7 @@ Partial Public Class Form1
                 G9DButton.BackColor = Color.Yellow
             End If
 
-            Dim Y As String = G9DButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Y
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G9DButton.Text
 
         Catch
 
@@ -183,8 +181,7 @@ Partial Public Class Form1
                 G0AButton.BackColor = Color.Yellow
             End If
 
-            Dim Y As String = G0AButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Y
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G0AButton.Text
 
         Catch
 
@@ -238,8 +235,7 @@ Partial Public Class Form1
                 G0BButton.BackColor = Color.Yellow
             End If
 
-            Dim Y As String = G0BButton.Text
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Y
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G0BButton.Text
 
         Catch
 
@@ -678,9 +674,8 @@ Partial Public Class Form1
                 E1AButton.BackColor = Color.Yellow
             End If
 
-            Dim Y As String = E1AButton.Text
             ' The title names the Extra section, unlike the General handlers.
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Y
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E1AButton.Text
 
         Catch
 
@@ -738,8 +733,7 @@ Partial Public Class Form1
                 E1BButton.BackColor = Color.Yellow
             End If
 
-            Dim Y As String = E1BButton.Text
-            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & Y
+            Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E1BButton.Text
 
         Catch
 

@@ -144,14 +144,11 @@ Partial Public Class Form1
                 T0BButton.BackColor = Color.Yellow
             End If
 
-            ' Inside this handler the local Name hides the form's own Name property.
-            Dim Name As String
             ' The title is built from the button's caption, so renaming the button changes the
             ' title as well. There are two spaces before the caption in the title text.
-            Name = T0BButton.Text
 
             'This line adds the sub-element's name which is currently hovered with a mouse to the software's title
-            Me.Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & Name
+            Me.Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T0BButton.Text
 
         Catch
 
@@ -277,12 +274,8 @@ Partial Public Class Form1
                 T0CButton.BackColor = Color.Yellow
             End If
 
-            ' This local hides the form's Name property within the handler.
-            Dim Name As String
-            Name = T0CButton.Text
-
             'This line adds the sub-element's name which is currently hovered with a mouse to the software's title
-            Me.Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & Name
+            Me.Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T0CButton.Text
 
 
         Catch
@@ -406,12 +399,8 @@ Partial Public Class Form1
                 G1AButton.BackColor = Color.Yellow
             End If
 
-            ' The local Name hides the form's Name property here.
-            Dim Name As String
-            Name = G1AButton.Text
-
             'This line adds the sub-element's name which is currently hovered with a mouse to the software's title
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Name
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G1AButton.Text
 
         Catch
 
@@ -530,12 +519,8 @@ Partial Public Class Form1
                 G1BButton.BackColor = Color.Yellow
             End If
 
-            ' The local Name hides the form's Name property.
-            Dim Name As String
-            Name = G1BButton.Text
-
             'This line adds the sub-element's name which is currently hovered with a mouse to the software's title
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Name
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G1BButton.Text
 
         Catch
 
@@ -647,12 +632,8 @@ Partial Public Class Form1
                 G1CButton.BackColor = Color.Yellow
             End If
 
-            ' The local Name hides the form's Name property.
-            Dim Name As String
-            Name = G1CButton.Text
-
             'This line adds the sub-element's name which is currently hovered with a mouse to the software's title
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Name
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G1CButton.Text
 
         Catch
 
@@ -764,12 +745,8 @@ Partial Public Class Form1
                 G1DButton.BackColor = Color.Yellow
             End If
 
-            ' The local Name hides the form's Name property.
-            Dim Name As String
-            Name = G1DButton.Text
-
             'This line adds the sub-element's name which is currently hovered with a mouse to the software's title
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Name
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G1DButton.Text
 
         Catch
 
@@ -883,12 +860,8 @@ Partial Public Class Form1
                 G1EButton.BackColor = Color.Yellow
             End If
 
-            ' The local Name hides the form's Name property.
-            Dim Name As String
-            Name = G1EButton.Text
-
             'This line adds the sub-element's name which is currently hovered with a mouse to the software's title
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Name
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G1EButton.Text
 
         Catch
 
@@ -999,12 +972,8 @@ Partial Public Class Form1
                 G2AButton.BackColor = Color.Yellow
             End If
 
-            ' The local Name hides the form's Name property.
-            Dim Name As String
-            Name = G2AButton.Text
-
             'This line adds the sub-element's name which is currently hovered with a mouse to the software's title
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Name
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G2AButton.Text
 
         Catch
 
@@ -1116,12 +1085,8 @@ Partial Public Class Form1
                 G2BButton.BackColor = Color.Yellow
             End If
 
-            ' The local Name hides the form's Name property.
-            Dim Name As String
-            Name = G2BButton.Text
-
             'This line adds the sub-element's name which is currently hovered with a mouse to the software's title
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Name
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G2BButton.Text
 
         Catch
 
@@ -1232,12 +1197,8 @@ Partial Public Class Form1
                 G2CButton.BackColor = Color.Yellow
             End If
 
-            ' The local Name hides the form's Name property.
-            Dim Name As String
-            Name = G2CButton.Text
-
             'This line adds the sub-element's name which is currently hovered with a mouse to the software's title
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Name
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G2CButton.Text
 
         Catch
 
@@ -1350,12 +1311,8 @@ Partial Public Class Form1
                 G2DButton.BackColor = Color.Yellow
             End If
 
-            ' The local Name hides the form's Name property.
-            Dim Name As String
-            Name = G2DButton.Text
-
             'This line adds the sub-element's name which is currently hovered with a mouse to the software's title
-            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & Name
+            Me.Text = "Ham Radio License Complete - General Section - Sub-Element  " & G2DButton.Text
 
         Catch
 

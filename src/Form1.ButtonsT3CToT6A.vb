@@ -76,9 +76,8 @@ Partial Public Class Form1
                 T3DButton.BackColor = Color.Yellow
             End If
 
-            Dim SelectedText As String = T3DButton.Text
             ' MouseLeave puts back the title without this suffix.
-            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & SelectedText
+            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T3DButton.Text
         Catch
         End Try
     End Sub
@@ -129,8 +128,7 @@ Partial Public Class Form1
                 T4AButton.BackColor = Color.Yellow
             End If
 
-            Dim SelectedText As String = T4AButton.Text
-            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & SelectedText
+            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T4AButton.Text
         Catch
         End Try
     End Sub
@@ -177,8 +175,7 @@ Partial Public Class Form1
                 T4BButton.BackColor = Color.Yellow
             End If
 
-            Dim SelectedText As String = T4BButton.Text
-            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & SelectedText
+            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T4BButton.Text
         Catch
         End Try
     End Sub
@@ -225,8 +222,7 @@ Partial Public Class Form1
                 T4CButton.BackColor = Color.Yellow
             End If
 
-            Dim SelectedText As String = T4CButton.Text
-            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & SelectedText
+            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T4CButton.Text
         Catch
         End Try
     End Sub
@@ -273,8 +269,7 @@ Partial Public Class Form1
                 T4DButton.BackColor = Color.Yellow
             End If
 
-            Dim SelectedText As String = T4DButton.Text
-            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & SelectedText
+            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T4DButton.Text
         Catch
         End Try
     End Sub
@@ -321,8 +316,7 @@ Partial Public Class Form1
                 T4EButton.BackColor = Color.Yellow
             End If
 
-            Dim SelectedText As String = T4EButton.Text
-            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & SelectedText
+            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T4EButton.Text
         Catch
         End Try
     End Sub
@@ -369,8 +363,7 @@ Partial Public Class Form1
                 T5AButton.BackColor = Color.Yellow
             End If
 
-            Dim SelectedText As String = T5AButton.Text
-            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & SelectedText
+            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T5AButton.Text
         Catch
         End Try
     End Sub
@@ -417,8 +410,7 @@ Partial Public Class Form1
                 T5BButton.BackColor = Color.Yellow
             End If
 
-            Dim SelectedText As String = T5BButton.Text
-            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & SelectedText
+            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T5BButton.Text
         Catch
         End Try
     End Sub
@@ -465,8 +457,7 @@ Partial Public Class Form1
                 T5CButton.BackColor = Color.Yellow
             End If
 
-            Dim SelectedText As String = T5CButton.Text
-            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & SelectedText
+            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T5CButton.Text
         Catch
         End Try
     End Sub
@@ -513,8 +504,7 @@ Partial Public Class Form1
                 T5DButton.BackColor = Color.Yellow
             End If
 
-            Dim SelectedText As String = T5DButton.Text
-            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & SelectedText
+            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T5DButton.Text
         Catch
         End Try
     End Sub
@@ -561,8 +551,7 @@ Partial Public Class Form1
                 T6AButton.BackColor = Color.Yellow
             End If
 
-            Dim SelectedText As String = T6AButton.Text
-            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & SelectedText
+            Text = "Ham Radio License Complete - Technician Section - Sub-Element  " & T6AButton.Text
         Catch
         End Try
     End Sub

@@ -69,10 +69,9 @@ Partial Public Class Form1
                 T6BButton.BackColor = Color.Yellow
             End If
 
-            Dim MyButtonText As String = T6BButton.Text
             ' The literal "Sub-Element " already ends in a space and another " " is appended after
             ' it, so two spaces come before the button text.
-            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & MyButtonText
+            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & T6BButton.Text
 
         Catch
         End Try
@@ -128,8 +127,7 @@ Partial Public Class Form1
                 T6CButton.BackColor = Color.Yellow
             End If
 
-            Dim MyButtonText As String = T6CButton.Text
-            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & MyButtonText
+            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & T6CButton.Text
 
         Catch
         End Try
@@ -182,8 +180,7 @@ Partial Public Class Form1
                 T7AButton.BackColor = Color.Yellow
             End If
 
-            Dim MyButtonText As String = T7AButton.Text
-            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & MyButtonText
+            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & T7AButton.Text
 
         Catch
         End Try
@@ -236,8 +233,7 @@ Partial Public Class Form1
                 T7BButton.BackColor = Color.Yellow
             End If
 
-            Dim MyButtonText As String = T7BButton.Text
-            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & MyButtonText
+            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & T7BButton.Text
 
         Catch
         End Try
@@ -290,8 +286,7 @@ Partial Public Class Form1
                 T8AButton.BackColor = Color.Yellow
             End If
 
-            Dim MyButtonText As String = T8AButton.Text
-            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & MyButtonText
+            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & T8AButton.Text
 
         Catch
         End Try
@@ -344,8 +339,7 @@ Partial Public Class Form1
                 T8BButton.BackColor = Color.Yellow
             End If
 
-            Dim MyButtonText As String = T8BButton.Text
-            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & MyButtonText
+            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & T8BButton.Text
 
         Catch
         End Try
@@ -398,8 +392,7 @@ Partial Public Class Form1
                 T8CButton.BackColor = Color.Yellow
             End If
 
-            Dim MyButtonText As String = T8CButton.Text
-            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & MyButtonText
+            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & T8CButton.Text
 
         Catch
         End Try
@@ -452,8 +445,7 @@ Partial Public Class Form1
                 T9AButton.BackColor = Color.Yellow
             End If
 
-            Dim MyButtonText As String = T9AButton.Text
-            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & MyButtonText
+            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & T9AButton.Text
 
         Catch
         End Try
@@ -506,8 +498,7 @@ Partial Public Class Form1
                 T9BButton.BackColor = Color.Yellow
             End If
 
-            Dim MyButtonText As String = T9BButton.Text
-            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & MyButtonText
+            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & T9BButton.Text
 
         Catch
         End Try
@@ -560,8 +551,7 @@ Partial Public Class Form1
                 T9CButton.BackColor = Color.Yellow
             End If
 
-            Dim MyButtonText As String = T9CButton.Text
-            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & MyButtonText
+            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & T9CButton.Text
 
         Catch
         End Try
@@ -616,8 +606,7 @@ Partial Public Class Form1
                 T0AButton.BackColor = Color.Yellow
             End If
 
-            Dim MyButtonText As String = T0AButton.Text
-            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & MyButtonText
+            Me.Text = "Ham Radio License Complete - Technician Section" & " - " & "Sub-Element " & " " & T0AButton.Text
 
         Catch
         End Try

@@ -96,10 +96,9 @@ Partial Public Class Form1
                 T1AButton.BackColor = Color.Yellow
             End If
 
-            Dim SubelementButtonNumberText As String = T1AButton.Text
             ' Two spaces separate the label from the button text. MouseLeave restores the plain
             ' section title.
-            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & SubelementButtonNumberText)
+            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & T1AButton.Text)
 
         Catch
         End Try
@@ -172,8 +171,7 @@ Partial Public Class Form1
                 T1BButton.BackColor = Color.Yellow
             End If
 
-            Dim SubelementButtonNumberText As String = T1BButton.Text
-            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & SubelementButtonNumberText)
+            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & T1BButton.Text)
 
         Catch
         End Try
@@ -236,8 +234,7 @@ Partial Public Class Form1
                 T1CButton.BackColor = Color.Yellow
             End If
 
-            Dim SubelementButtonNumberText As String = T1CButton.Text
-            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & SubelementButtonNumberText)
+            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & T1CButton.Text)
 
         Catch
         End Try
@@ -298,8 +295,7 @@ Partial Public Class Form1
                 T1DButton.BackColor = Color.Yellow
             End If
 
-            Dim SubelementButtonNumberText As String = T1DButton.Text
-            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & SubelementButtonNumberText)
+            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & T1DButton.Text)
 
         Catch
         End Try
@@ -360,8 +356,7 @@ Partial Public Class Form1
                 T2AButton.BackColor = Color.Yellow
             End If
 
-            Dim SubelementButtonNumberText As String = T2AButton.Text
-            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & SubelementButtonNumberText)
+            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & T2AButton.Text)
 
         Catch
         End Try
@@ -422,8 +417,7 @@ Partial Public Class Form1
                 T2BButton.BackColor = Color.Yellow
             End If
 
-            Dim SubelementButtonNumberText As String = T2BButton.Text
-            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & SubelementButtonNumberText)
+            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & T2BButton.Text)
 
         Catch
         End Try
@@ -484,8 +478,7 @@ Partial Public Class Form1
                 T2CButton.BackColor = Color.Yellow
             End If
 
-            Dim SubelementButtonNumberText As String = T2CButton.Text
-            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & SubelementButtonNumberText)
+            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & T2CButton.Text)
 
         Catch
         End Try
@@ -546,8 +539,7 @@ Partial Public Class Form1
                 T2DButton.BackColor = Color.Yellow
             End If
 
-            Dim SubelementButtonNumberText As String = T2DButton.Text
-            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & SubelementButtonNumberText)
+            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & T2DButton.Text)
 
         Catch
         End Try
@@ -608,8 +600,7 @@ Partial Public Class Form1
                 T3AButton.BackColor = Color.Yellow
             End If
 
-            Dim SubelementButtonNumberText As String = T3AButton.Text
-            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & SubelementButtonNumberText)
+            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & T3AButton.Text)
 
         Catch
         End Try
@@ -670,8 +661,7 @@ Partial Public Class Form1
                 T3BButton.BackColor = Color.Yellow
             End If
 
-            Dim SubelementButtonNumberText As String = T3BButton.Text
-            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & SubelementButtonNumberText)
+            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & T3BButton.Text)
 
         Catch
         End Try
@@ -731,8 +721,7 @@ Partial Public Class Form1
                 T3CButton.BackColor = Color.Yellow
             End If
 
-            Dim SubelementButtonNumberText As String = T3CButton.Text
-            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & SubelementButtonNumberText)
+            Me.Text = ("Ham Radio License Complete - Technician Section - Sub-Element  " & T3CButton.Text)
 
         Catch
         End Try
