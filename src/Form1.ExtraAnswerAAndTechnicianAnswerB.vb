@@ -37,8 +37,8 @@ Partial Public Class Form1
             Else
                 ' The correct answer is read from the same position as the comparison, before
                 ' advancing, so the message names the answer to the missed question.
-                Dim CorrectMessage As String = BindingContext(DataSet11, "Table1.Answer").Current
-                MessageBox.Show("The Correct Answer is  " & CorrectMessage, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Dim CorrectChoice As String = BindingContext(DataSet11, "Table1.Answer").Current
+                MessageBox.Show("The Correct Answer is  " & CorrectChoice, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 WrongAnswers += 1
                 TextBoxWrongAnswers.Text = CStr(WrongAnswers)
@@ -47,115 +47,115 @@ Partial Public Class Form1
 
             ' The question number is read before ExtraNextQuestion moves the binding, so the topic
             ' is taken from the question just answered.
-            Dim Questions As String = BindingContext(DataSet11, "Table1.Question Number").Current
+            Dim QuestionNumber As String = BindingContext(DataSet11, "Table1.Question Number").Current
 
             ' Select Case True runs the first Case whose Like test is true. Each pattern is a
             ' distinct three-character prefix, so at most one topic box changes and the order of
             ' the Cases has no effect. A question number that matches no prefix updates no box,
             ' but the totals still count it.
             Select Case True ' Starts the select structure.
-                Case Questions Like "E1A*"
+                Case QuestionNumber Like "E1A*"
                     ' The figures passed are the session-wide counters, not counts for this topic.
                     ' The box therefore shows the overall rate at the moment a question from this
                     ' topic was last answered, for example 3 right of 4 in total.
                     E1ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E1B*"
+                Case QuestionNumber Like "E1B*"
                     E1BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E1C*"
+                Case QuestionNumber Like "E1C*"
                     E1CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E1D*"
+                Case QuestionNumber Like "E1D*"
                     E1DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E1E*"
+                Case QuestionNumber Like "E1E*"
                     E1ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E1F*"
+                Case QuestionNumber Like "E1F*"
                     E1FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E2A*"
+                Case QuestionNumber Like "E2A*"
                     E2ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E2B*"
+                Case QuestionNumber Like "E2B*"
                     E2BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E2C*"
+                Case QuestionNumber Like "E2C*"
                     E2CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E2D*"
+                Case QuestionNumber Like "E2D*"
                     E2DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E2E*"
+                Case QuestionNumber Like "E2E*"
                     E2ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E3A*"
+                Case QuestionNumber Like "E3A*"
                     E3ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E3B*"
+                Case QuestionNumber Like "E3B*"
                     E3BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E3C*"
+                Case QuestionNumber Like "E3C*"
                     E3CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E4A*"
+                Case QuestionNumber Like "E4A*"
                     E4ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E4B*"
+                Case QuestionNumber Like "E4B*"
                     E4BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E4C*"
+                Case QuestionNumber Like "E4C*"
                     E4CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E4D*"
+                Case QuestionNumber Like "E4D*"
                     E4DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E4E*"
+                Case QuestionNumber Like "E4E*"
                     E4ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E5A*"
+                Case QuestionNumber Like "E5A*"
                     E5ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E5B*"
+                Case QuestionNumber Like "E5B*"
                     E5BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E5C*"
+                Case QuestionNumber Like "E5C*"
                     E5CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E5D*"
+                Case QuestionNumber Like "E5D*"
                     E5DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E6A*"
+                Case QuestionNumber Like "E6A*"
                     E6ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E6B*"
+                Case QuestionNumber Like "E6B*"
                     E6BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E6C*"
+                Case QuestionNumber Like "E6C*"
                     E6CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E6D*"
+                Case QuestionNumber Like "E6D*"
                     E6DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E6E*"
+                Case QuestionNumber Like "E6E*"
                     E6ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E6F*"
+                Case QuestionNumber Like "E6F*"
                     E6FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E7A*"
+                Case QuestionNumber Like "E7A*"
                     E7ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E7B*"
+                Case QuestionNumber Like "E7B*"
                     E7BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E7C*"
+                Case QuestionNumber Like "E7C*"
                     E7CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E7D*"
+                Case QuestionNumber Like "E7D*"
                     E7DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E7E*"
+                Case QuestionNumber Like "E7E*"
                     E7ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E7F*"
+                Case QuestionNumber Like "E7F*"
                     E7FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E7G*"
+                Case QuestionNumber Like "E7G*"
                     E7GTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E7H*"
+                Case QuestionNumber Like "E7H*"
                     E7HTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E8A*"
+                Case QuestionNumber Like "E8A*"
                     E8ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E8B*"
+                Case QuestionNumber Like "E8B*"
                     E8BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E8C*"
+                Case QuestionNumber Like "E8C*"
                     E8CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E8D*"
+                Case QuestionNumber Like "E8D*"
                     E8DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E9A*"
+                Case QuestionNumber Like "E9A*"
                     E9ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E9B*"
+                Case QuestionNumber Like "E9B*"
                     E9BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E9C*"
+                Case QuestionNumber Like "E9C*"
                     E9CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E9D*"
+                Case QuestionNumber Like "E9D*"
                     E9DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E9E*"
+                Case QuestionNumber Like "E9E*"
                     E9ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E9F*"
+                Case QuestionNumber Like "E9F*"
                     E9FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E9G*"
+                Case QuestionNumber Like "E9G*"
                     E9GTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E9H*"
+                Case QuestionNumber Like "E9H*"
                     E9HTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "E0A*"
+                Case QuestionNumber Like "E0A*"
                     E0ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
             End Select
 
@@ -198,100 +198,96 @@ Partial Public Class Form1
     Private Sub TechnicianAnswerBButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TechnicianAnswerBButton.Click
         Try
 
-            ' CShort throws OverflowException once the sum passes 32767. The Catch then ends the
-            ' click before TotalAnswers is assigned, and no counter, box or question changes.
-            TotalAnswers = CShort(TotalAnswers + 1)
+            TotalAnswers = TotalAnswers + 1
 
             If BindingContext(DataSet11, "Table1.Answer").Current = "B" Then
-                ' This conversion overflows at the same limit as the total. Since it is never
-                ' greater than the total, the total's conversion fails first.
-                CorrectAnswers = CShort(CorrectAnswers + 1)
+                CorrectAnswers = CorrectAnswers + 1
                 TextBoxCorrectAnswers.Text = CorrectAnswers
 
             Else
-                Dim CorrectMessage As String = BindingContext(DataSet11, "Table1.Answer").Current
-                MessageBox.Show("The Correct Answer is  " & CorrectMessage, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Dim CorrectChoice As String = BindingContext(DataSet11, "Table1.Answer").Current
+                MessageBox.Show("The Correct Answer is  " & CorrectChoice, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
-                WrongAnswers = CShort(WrongAnswers + 1)
+                WrongAnswers = WrongAnswers + 1
                 TextBoxWrongAnswers.Text = WrongAnswers
             End If
 
 
             ' The question number is read before TechnicianNextQuestion runs, so the topic matches
             ' the answered question.
-            Dim Questions As String = BindingContext(DataSet11, "Table1.Question Number").Current
+            Dim QuestionNumber As String = BindingContext(DataSet11, "Table1.Question Number").Current
             ' The Technician topics run from T0A to T9C. As with the Extra list, at most one
             ' prefix can match.
             Select Case True ' Starts the select structure.
-                Case Questions Like "T1A*"
+                Case QuestionNumber Like "T1A*"
                     T1ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T1B*"
+                Case QuestionNumber Like "T1B*"
                     T1BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T1C*"
+                Case QuestionNumber Like "T1C*"
                     T1CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T1D*"
+                Case QuestionNumber Like "T1D*"
                     T1DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T2A*"
+                Case QuestionNumber Like "T2A*"
                     T2ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T2B*"
+                Case QuestionNumber Like "T2B*"
                     T2BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T2C*"
+                Case QuestionNumber Like "T2C*"
                     T2CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T2D*"
+                Case QuestionNumber Like "T2D*"
                     T2DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T3A*"
+                Case QuestionNumber Like "T3A*"
                     T3ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T3B*"
+                Case QuestionNumber Like "T3B*"
                     T3BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T3C*"
+                Case QuestionNumber Like "T3C*"
                     T3CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T3D*"
+                Case QuestionNumber Like "T3D*"
                     T3DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T4A*"
+                Case QuestionNumber Like "T4A*"
                     T4ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T4B*"
+                Case QuestionNumber Like "T4B*"
                     T4BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T4C*"
+                Case QuestionNumber Like "T4C*"
                     T4CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T4D*"
+                Case QuestionNumber Like "T4D*"
                     T4DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T4E*"
+                Case QuestionNumber Like "T4E*"
                     T4ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T5A*"
+                Case QuestionNumber Like "T5A*"
                     T5ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T5B*"
+                Case QuestionNumber Like "T5B*"
                     T5BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T5C*"
+                Case QuestionNumber Like "T5C*"
                     T5CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T5D*"
+                Case QuestionNumber Like "T5D*"
                     T5DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T6A*"
+                Case QuestionNumber Like "T6A*"
                     T6ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T6B*"
+                Case QuestionNumber Like "T6B*"
                     T6BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T6C*"
+                Case QuestionNumber Like "T6C*"
                     T6CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T7A*"
+                Case QuestionNumber Like "T7A*"
                     T7ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T7B*"
+                Case QuestionNumber Like "T7B*"
                     T7BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T8A*"
+                Case QuestionNumber Like "T8A*"
                     T8ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T8B*"
+                Case QuestionNumber Like "T8B*"
                     T8BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T8C*"
+                Case QuestionNumber Like "T8C*"
                     T8CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T9A*"
+                Case QuestionNumber Like "T9A*"
                     T9ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T9B*"
+                Case QuestionNumber Like "T9B*"
                     T9BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T9C*"
+                Case QuestionNumber Like "T9C*"
                     T9CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T0A*"
+                Case QuestionNumber Like "T0A*"
                     T0ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T0B*"
+                Case QuestionNumber Like "T0B*"
                     T0BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-                Case Questions Like "T0C*"
+                Case QuestionNumber Like "T0C*"
                     T0CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
             End Select
 

@@ -16,131 +16,95 @@ Partial Public Class Form1
                 ' The Integer counter is converted implicitly to the text box string.
                 TextBoxCorrectAnswers.Text = CorrectAnswers
             Else
-                Dim sCorrectAnswer As String
+                Dim CorrectChoice As String
                 ' This reads the Answer column again from the same current row, so the message
                 ' shows the letter that failed the test above.
-                sCorrectAnswer = Me.BindingContext(Me.DataSet11, "Table1.Answer").Current
+                CorrectChoice = Me.BindingContext(Me.DataSet11, "Table1.Answer").Current
                 ' The box is modal. The wrong count, the group rate and the move to the next
                 ' question all wait until the learner clicks OK.
-                MessageBox.Show("The Correct Answer is  " & sCorrectAnswer, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("The Correct Answer is  " & CorrectChoice, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 WrongAnswers += 1
                 TextBoxWrongAnswers.Text = WrongAnswers
             End If
-            Dim HitRatePercent As String
-            Dim sqno As String
+            Dim QuestionNumber As String
             ' The question number is read before GeneralNextQuestion, so the group is taken from
             ' the question just scored.
-            sqno = Me.BindingContext(Me.DataSet11, "Table1.Question Number").Current
+            QuestionNumber = Me.BindingContext(Me.DataSet11, "Table1.Question Number").Current
             ' Like with a trailing * matches on the three-character prefix only. Every prefix is
             ' distinct, so at most one branch runs and the branch order does not matter. A number
             ' that matches no prefix updates no group box, but the totals above still count it.
-            If sqno Like "G1A*" Then
+            If QuestionNumber Like "G1A*" Then
                 ' Every branch passes the same session-wide CorrectAnswers and TotalAnswers. Only
                 ' the text box that receives the result differs from branch to branch.
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G1ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "G1B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G1BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G1C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G1CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G1D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G1DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G1E*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G1ETextBox.Text = HitRatePercent
-            ElseIf sqno Like "G2A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G2ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "G2B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G2BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G2C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G2CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G2D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G2DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G2E*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G2ETextBox.Text = HitRatePercent
-            ElseIf sqno Like "G2F*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G2FTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G3A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G3ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "G3B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G3BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G3C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G3CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G4A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G4ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "G4B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G4BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G4C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G4CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G4D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G4DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G4E*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G4ETextBox.Text = HitRatePercent
-            ElseIf sqno Like "G5A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G5ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "G5B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G5BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G5C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G5CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G6A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G6ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "G6B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G6BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G6C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G6CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G7A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G7ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "G7B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G7BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G8A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G8ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "G8B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G8BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G9A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G9ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "G9B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G9BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G9C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G9CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G9D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G9DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "G0A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G0ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "G0B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                G0BTextBox.Text = HitRatePercent
+                G1ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G1B*" Then
+                G1BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G1C*" Then
+                G1CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G1D*" Then
+                G1DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G1E*" Then
+                G1ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G2A*" Then
+                G2ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G2B*" Then
+                G2BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G2C*" Then
+                G2CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G2D*" Then
+                G2DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G2E*" Then
+                G2ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G2F*" Then
+                G2FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G3A*" Then
+                G3ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G3B*" Then
+                G3BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G3C*" Then
+                G3CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G4A*" Then
+                G4ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G4B*" Then
+                G4BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G4C*" Then
+                G4CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G4D*" Then
+                G4DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G4E*" Then
+                G4ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G5A*" Then
+                G5ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G5B*" Then
+                G5BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G5C*" Then
+                G5CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G6A*" Then
+                G6ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G6B*" Then
+                G6BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G6C*" Then
+                G6CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G7A*" Then
+                G7ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G7B*" Then
+                G7BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G8A*" Then
+                G8ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G8B*" Then
+                G8BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G9A*" Then
+                G9ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G9B*" Then
+                G9BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G9C*" Then
+                G9CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G9D*" Then
+                G9DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G0A*" Then
+                G0ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "G0B*" Then
+                G0BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
             End If
             ' This call is inside the Try. Any exception raised above skips it, and the empty
             ' Catch shows no message, so the same question stays up with the counters already
@@ -182,173 +146,122 @@ Partial Public Class Form1
                 CorrectAnswers += 1
                 TextBoxCorrectAnswers.Text = CorrectAnswers
             Else
-                Dim sCorrectAnswer As String
-                sCorrectAnswer = Me.BindingContext(Me.DataSet11, "Table1.Answer").Current
+                Dim CorrectChoice As String
+                CorrectChoice = Me.BindingContext(Me.DataSet11, "Table1.Answer").Current
                 ' The modal box holds back the wrong count, the group rate and ExtraNextQuestion
                 ' until it is closed.
-                MessageBox.Show("The Correct Answer is  " & sCorrectAnswer, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("The Correct Answer is  " & CorrectChoice, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 WrongAnswers += 1
                 TextBoxWrongAnswers.Text = WrongAnswers
             End If
-            Dim HitRatePercent As String
-            Dim sqno As String
+            Dim QuestionNumber As String
             ' The question number is taken before ExtraNextQuestion, so the rate goes to the group
             ' of the question just answered.
-            sqno = Me.BindingContext(Me.DataSet11, "Table1.Question Number").Current
+            QuestionNumber = Me.BindingContext(Me.DataSet11, "Table1.Question Number").Current
             ' The prefix match on three characters selects at most one group box. A number outside
             ' these prefixes changes no group box, but it is still counted in the totals.
-            If sqno Like "E1A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E1ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "E1B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E1BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E1C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E1CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E1D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E1DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E1E*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E1ETextBox.Text = HitRatePercent
-            ElseIf sqno Like "E1F*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E1FTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E2A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E2ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "E2B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E2BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E2C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E2CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E2D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E2DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E2E*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E2ETextBox.Text = HitRatePercent
-            ElseIf sqno Like "E3A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E3ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "E3B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E3BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E3C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E3CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E4A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E4ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "E4B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E4BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E4C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E4CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E4D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E4DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E4E*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E4ETextBox.Text = HitRatePercent
-            ElseIf sqno Like "E5A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E5ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "E5B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E5BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E5C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E5CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E5D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E5DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E6A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E6ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "E6B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E6BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E6C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E6CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E6D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E6DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E6E*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E6ETextBox.Text = HitRatePercent
-            ElseIf sqno Like "E6F*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E6FTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E7A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E7ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "E7B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E7BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E7C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E7CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E7D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E7DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E7E*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E7ETextBox.Text = HitRatePercent
-            ElseIf sqno Like "E7F*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E7FTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E7G*" Then
+            If QuestionNumber Like "E1A*" Then
+                E1ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E1B*" Then
+                E1BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E1C*" Then
+                E1CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E1D*" Then
+                E1DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E1E*" Then
+                E1ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E1F*" Then
+                E1FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E2A*" Then
+                E2ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E2B*" Then
+                E2BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E2C*" Then
+                E2CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E2D*" Then
+                E2DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E2E*" Then
+                E2ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E3A*" Then
+                E3ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E3B*" Then
+                E3BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E3C*" Then
+                E3CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E4A*" Then
+                E4ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E4B*" Then
+                E4BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E4C*" Then
+                E4CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E4D*" Then
+                E4DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E4E*" Then
+                E4ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E5A*" Then
+                E5ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E5B*" Then
+                E5BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E5C*" Then
+                E5CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E5D*" Then
+                E5DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E6A*" Then
+                E6ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E6B*" Then
+                E6BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E6C*" Then
+                E6CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E6D*" Then
+                E6DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E6E*" Then
+                E6ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E6F*" Then
+                E6FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E7A*" Then
+                E7ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E7B*" Then
+                E7BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E7C*" Then
+                E7CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E7D*" Then
+                E7DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E7E*" Then
+                E7ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E7F*" Then
+                E7FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E7G*" Then
                 ' The E7 groups run through H, as do the E9 groups further down. Any new group
                 ' letter needs both its own branch and its own text box.
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E7GTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E7H*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E7HTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E8A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E8ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "E8B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E8BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E8C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E8CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E8D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E8DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E9A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E9ATextBox.Text = HitRatePercent
-            ElseIf sqno Like "E9B*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E9BTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E9C*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E9CTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E9D*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E9DTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E9E*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E9ETextBox.Text = HitRatePercent
-            ElseIf sqno Like "E9F*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E9FTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E9G*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E9GTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E9H*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E9HTextBox.Text = HitRatePercent
-            ElseIf sqno Like "E0A*" Then
-                HitRatePercent = HitRate(CorrectAnswers, TotalAnswers)
-                E0ATextBox.Text = HitRatePercent
+                E7GTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E7H*" Then
+                E7HTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E8A*" Then
+                E8ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E8B*" Then
+                E8BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E8C*" Then
+                E8CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E8D*" Then
+                E8DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E9A*" Then
+                E9ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E9B*" Then
+                E9BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E9C*" Then
+                E9CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E9D*" Then
+                E9DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E9E*" Then
+                E9ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E9F*" Then
+                E9FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E9G*" Then
+                E9GTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E9H*" Then
+                E9HTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
+            ElseIf QuestionNumber Like "E0A*" Then
+                E0ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
             End If
             ' This call is skipped when anything above throws. The empty Catch leaves the current
             ' question in place without a message.

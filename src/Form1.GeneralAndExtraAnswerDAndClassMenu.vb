@@ -29,84 +29,84 @@ Partial Public Class Form1
             End If
 
             'Update Hit Rate
-            Dim FindFileNum As String
+            Dim QuestionNumber As String
             ' The question number is read while the answered question is still the current row. It
             ' has to happen before GeneralNextQuestion moves the position.
-            FindFileNum = CStr(BindingContext(DataSet11, "Table1.Question Number").Current)
+            QuestionNumber = CStr(BindingContext(DataSet11, "Table1.Question Number").Current)
 
             'Find the correct file.
-            If FindFileNum Like "G1A*" Then
+            If QuestionNumber Like "G1A*" Then
                 ' Every topic box gets the rate from the session-wide CorrectAnswers and
                 ' TotalAnswers, not from counts kept per topic. The box shows the overall rate as
                 ' it stood when a question from that topic was last answered.
                 G1ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G1B*" Then
+            ElseIf QuestionNumber Like "G1B*" Then
                 G1BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G1C*" Then
+            ElseIf QuestionNumber Like "G1C*" Then
                 G1CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G1D*" Then
+            ElseIf QuestionNumber Like "G1D*" Then
                 G1DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G1E*" Then
+            ElseIf QuestionNumber Like "G1E*" Then
                 G1ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G2A*" Then
+            ElseIf QuestionNumber Like "G2A*" Then
                 G2ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G2B*" Then
+            ElseIf QuestionNumber Like "G2B*" Then
                 G2BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G2C*" Then
+            ElseIf QuestionNumber Like "G2C*" Then
                 G2CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G2D*" Then
+            ElseIf QuestionNumber Like "G2D*" Then
                 G2DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G2E*" Then
+            ElseIf QuestionNumber Like "G2E*" Then
                 G2ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G2F*" Then
+            ElseIf QuestionNumber Like "G2F*" Then
                 G2FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G3A*" Then
+            ElseIf QuestionNumber Like "G3A*" Then
                 G3ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G3B*" Then
+            ElseIf QuestionNumber Like "G3B*" Then
                 G3BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G3C*" Then
+            ElseIf QuestionNumber Like "G3C*" Then
                 G3CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G4A*" Then
+            ElseIf QuestionNumber Like "G4A*" Then
                 G4ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G4B*" Then
+            ElseIf QuestionNumber Like "G4B*" Then
                 G4BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G4C*" Then
+            ElseIf QuestionNumber Like "G4C*" Then
                 G4CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G4D*" Then
+            ElseIf QuestionNumber Like "G4D*" Then
                 G4DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G4E*" Then
+            ElseIf QuestionNumber Like "G4E*" Then
                 G4ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G5A*" Then
+            ElseIf QuestionNumber Like "G5A*" Then
                 G5ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G5B*" Then
+            ElseIf QuestionNumber Like "G5B*" Then
                 G5BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G5C*" Then
+            ElseIf QuestionNumber Like "G5C*" Then
                 G5CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G6A*" Then
+            ElseIf QuestionNumber Like "G6A*" Then
                 G6ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G6B*" Then
+            ElseIf QuestionNumber Like "G6B*" Then
                 G6BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G6C*" Then
+            ElseIf QuestionNumber Like "G6C*" Then
                 G6CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G7A*" Then
+            ElseIf QuestionNumber Like "G7A*" Then
                 G7ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G7B*" Then
+            ElseIf QuestionNumber Like "G7B*" Then
                 G7BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G8A*" Then
+            ElseIf QuestionNumber Like "G8A*" Then
                 G8ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G8B*" Then
+            ElseIf QuestionNumber Like "G8B*" Then
                 G8BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G9A*" Then
+            ElseIf QuestionNumber Like "G9A*" Then
                 G9ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G9B*" Then
+            ElseIf QuestionNumber Like "G9B*" Then
                 G9BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G9C*" Then
+            ElseIf QuestionNumber Like "G9C*" Then
                 G9CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G9D*" Then
+            ElseIf QuestionNumber Like "G9D*" Then
                 G9DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G0A*" Then
+            ElseIf QuestionNumber Like "G0A*" Then
                 G0ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "G0B*" Then
+            ElseIf QuestionNumber Like "G0B*" Then
                 G0BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
             End If
             ' Moves on only after scoring, so the score always belongs to the question that was on
@@ -153,110 +153,110 @@ Partial Public Class Form1
             End If
 
             'Update Hit Rate
-            Dim FindFileNum As String
+            Dim QuestionNumber As String
             ' This is read before ExtraNextQuestion, while the answered question is still current.
-            FindFileNum = CStr(BindingContext(DataSet11, "Table1.Question Number").Current)
+            QuestionNumber = CStr(BindingContext(DataSet11, "Table1.Question Number").Current)
 
             'Find the correct file.
-            If FindFileNum Like "E1A*" Then
+            If QuestionNumber Like "E1A*" Then
                 E1ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E1B*" Then
+            ElseIf QuestionNumber Like "E1B*" Then
                 E1BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E1C*" Then
+            ElseIf QuestionNumber Like "E1C*" Then
                 E1CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E1D*" Then
+            ElseIf QuestionNumber Like "E1D*" Then
                 E1DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E1E*" Then
+            ElseIf QuestionNumber Like "E1E*" Then
                 E1ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E1F*" Then
+            ElseIf QuestionNumber Like "E1F*" Then
                 E1FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E2A*" Then
+            ElseIf QuestionNumber Like "E2A*" Then
                 E2ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E2B*" Then
+            ElseIf QuestionNumber Like "E2B*" Then
                 E2BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E2C*" Then
+            ElseIf QuestionNumber Like "E2C*" Then
                 E2CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E2D*" Then
+            ElseIf QuestionNumber Like "E2D*" Then
                 E2DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E2E*" Then
+            ElseIf QuestionNumber Like "E2E*" Then
                 E2ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E3A*" Then
+            ElseIf QuestionNumber Like "E3A*" Then
                 E3ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E3B*" Then
+            ElseIf QuestionNumber Like "E3B*" Then
                 E3BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E3C*" Then
+            ElseIf QuestionNumber Like "E3C*" Then
                 E3CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E4A*" Then
+            ElseIf QuestionNumber Like "E4A*" Then
                 E4ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E4B*" Then
+            ElseIf QuestionNumber Like "E4B*" Then
                 E4BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E4C*" Then
+            ElseIf QuestionNumber Like "E4C*" Then
                 E4CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E4D*" Then
+            ElseIf QuestionNumber Like "E4D*" Then
                 E4DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E4E*" Then
+            ElseIf QuestionNumber Like "E4E*" Then
                 E4ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E5A*" Then
+            ElseIf QuestionNumber Like "E5A*" Then
                 E5ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E5B*" Then
+            ElseIf QuestionNumber Like "E5B*" Then
                 E5BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E5C*" Then
+            ElseIf QuestionNumber Like "E5C*" Then
                 E5CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E5D*" Then
+            ElseIf QuestionNumber Like "E5D*" Then
                 E5DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E6A*" Then
+            ElseIf QuestionNumber Like "E6A*" Then
                 E6ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E6B*" Then
+            ElseIf QuestionNumber Like "E6B*" Then
                 E6BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E6C*" Then
+            ElseIf QuestionNumber Like "E6C*" Then
                 E6CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E6D*" Then
+            ElseIf QuestionNumber Like "E6D*" Then
                 E6DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E6E*" Then
+            ElseIf QuestionNumber Like "E6E*" Then
                 E6ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E6F*" Then
+            ElseIf QuestionNumber Like "E6F*" Then
                 E6FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E7A*" Then
+            ElseIf QuestionNumber Like "E7A*" Then
                 E7ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E7B*" Then
+            ElseIf QuestionNumber Like "E7B*" Then
                 E7BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E7C*" Then
+            ElseIf QuestionNumber Like "E7C*" Then
                 E7CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E7D*" Then
+            ElseIf QuestionNumber Like "E7D*" Then
                 E7DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E7E*" Then
+            ElseIf QuestionNumber Like "E7E*" Then
                 E7ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E7F*" Then
+            ElseIf QuestionNumber Like "E7F*" Then
                 E7FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E7G*" Then
+            ElseIf QuestionNumber Like "E7G*" Then
                 E7GTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E7H*" Then
+            ElseIf QuestionNumber Like "E7H*" Then
                 E7HTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E8A*" Then
+            ElseIf QuestionNumber Like "E8A*" Then
                 E8ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E8B*" Then
+            ElseIf QuestionNumber Like "E8B*" Then
                 E8BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E8C*" Then
+            ElseIf QuestionNumber Like "E8C*" Then
                 E8CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E8D*" Then
+            ElseIf QuestionNumber Like "E8D*" Then
                 E8DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E9A*" Then
+            ElseIf QuestionNumber Like "E9A*" Then
                 E9ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E9B*" Then
+            ElseIf QuestionNumber Like "E9B*" Then
                 E9BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E9C*" Then
+            ElseIf QuestionNumber Like "E9C*" Then
                 E9CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E9D*" Then
+            ElseIf QuestionNumber Like "E9D*" Then
                 E9DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E9E*" Then
+            ElseIf QuestionNumber Like "E9E*" Then
                 E9ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E9F*" Then
+            ElseIf QuestionNumber Like "E9F*" Then
                 E9FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E9G*" Then
+            ElseIf QuestionNumber Like "E9G*" Then
                 E9GTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E9H*" Then
+            ElseIf QuestionNumber Like "E9H*" Then
                 E9HTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf FindFileNum Like "E0A*" Then
+            ElseIf QuestionNumber Like "E0A*" Then
                 E0ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
             End If
             ExtraNextQuestion()

@@ -35,10 +35,10 @@ Partial Public Class Form1
                 ' The Integer is converted to text implicitly when assigned.
                 TextBoxCorrectAnswers.Text = CorrectAnswers
             Else
-                Dim WrongCorrectAnswer As String = Me.BindingContext(DataSet11, "Table1.Answer").Current
+                Dim CorrectChoice As String = Me.BindingContext(DataSet11, "Table1.Answer").Current
                 ' The message box is modal, so the wrong count and its text box change only after
                 ' the user dismisses it.
-                MessageBox.Show("The Correct Answer is  " & WrongCorrectAnswer, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("The Correct Answer is  " & CorrectChoice, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 WrongAnswers = WrongAnswers + 1
                 TextBoxWrongAnswers.Text = WrongAnswers
             End If
@@ -47,84 +47,84 @@ Partial Public Class Form1
             ' This is read from the same current row as the answer, before the row moves on. A
             ' number matching none of the prefixes below updates no group box, but the totals
             ' above have already changed.
-            Dim BranchVariable As String = Me.BindingContext(DataSet11, "Table1.Question Number").Current
+            Dim QuestionNumber As String = Me.BindingContext(DataSet11, "Table1.Question Number").Current
 
             ' Each pattern is a three-character prefix followed by "*", so the full question
             ' number after the prefix can be anything. The prefixes are distinct, so at most one
             ' branch runs.
-            If BranchVariable Like "T1A*" Then
+            If QuestionNumber Like "T1A*" Then
                 ' Every group box gets the session-wide CorrectAnswers and TotalAnswers, not
                 ' counts kept for that group. The box shows the overall figures at the moment a
                 ' question of that group was last answered, so an earlier value is overwritten,
                 ' never accumulated.
                 T1ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T1B*" Then
+            ElseIf QuestionNumber Like "T1B*" Then
                 T1BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T1C*" Then
+            ElseIf QuestionNumber Like "T1C*" Then
                 T1CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T1D*" Then
+            ElseIf QuestionNumber Like "T1D*" Then
                 T1DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T2A*" Then
+            ElseIf QuestionNumber Like "T2A*" Then
                 T2ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T2B*" Then
+            ElseIf QuestionNumber Like "T2B*" Then
                 T2BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T2C*" Then
+            ElseIf QuestionNumber Like "T2C*" Then
                 T2CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T2D*" Then
+            ElseIf QuestionNumber Like "T2D*" Then
                 T2DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T3A*" Then
+            ElseIf QuestionNumber Like "T3A*" Then
                 T3ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T3B*" Then
+            ElseIf QuestionNumber Like "T3B*" Then
                 T3BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T3C*" Then
+            ElseIf QuestionNumber Like "T3C*" Then
                 T3CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T3D*" Then
+            ElseIf QuestionNumber Like "T3D*" Then
                 T3DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T4A*" Then
+            ElseIf QuestionNumber Like "T4A*" Then
                 T4ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T4B*" Then
+            ElseIf QuestionNumber Like "T4B*" Then
                 T4BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T4C*" Then
+            ElseIf QuestionNumber Like "T4C*" Then
                 T4CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T4D*" Then
+            ElseIf QuestionNumber Like "T4D*" Then
                 T4DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T4E*" Then
+            ElseIf QuestionNumber Like "T4E*" Then
                 T4ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T5A*" Then
+            ElseIf QuestionNumber Like "T5A*" Then
                 T5ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T5B*" Then
+            ElseIf QuestionNumber Like "T5B*" Then
                 T5BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T5C*" Then
+            ElseIf QuestionNumber Like "T5C*" Then
                 T5CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T5D*" Then
+            ElseIf QuestionNumber Like "T5D*" Then
                 T5DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T6A*" Then
+            ElseIf QuestionNumber Like "T6A*" Then
                 T6ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T6B*" Then
+            ElseIf QuestionNumber Like "T6B*" Then
                 T6BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T6C*" Then
+            ElseIf QuestionNumber Like "T6C*" Then
                 T6CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T7A*" Then
+            ElseIf QuestionNumber Like "T7A*" Then
                 T7ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T7B*" Then
+            ElseIf QuestionNumber Like "T7B*" Then
                 T7BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T8A*" Then
+            ElseIf QuestionNumber Like "T8A*" Then
                 T8ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T8B*" Then
+            ElseIf QuestionNumber Like "T8B*" Then
                 T8BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T8C*" Then
+            ElseIf QuestionNumber Like "T8C*" Then
                 T8CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T9A*" Then
+            ElseIf QuestionNumber Like "T9A*" Then
                 T9ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T9B*" Then
+            ElseIf QuestionNumber Like "T9B*" Then
                 T9BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T9C*" Then
+            ElseIf QuestionNumber Like "T9C*" Then
                 T9CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T0A*" Then
+            ElseIf QuestionNumber Like "T0A*" Then
                 T0ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T0B*" Then
+            ElseIf QuestionNumber Like "T0B*" Then
                 T0BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "T0C*" Then
+            ElseIf QuestionNumber Like "T0C*" Then
                 T0CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
             End If
 
@@ -164,85 +164,85 @@ Partial Public Class Form1
                 CorrectAnswers = CorrectAnswers + 1
                 TextBoxCorrectAnswers.Text = CorrectAnswers
             Else
-                Dim WrongCorrectAnswer As String = Me.BindingContext(DataSet11, "Table1.Answer").Current
-                MessageBox.Show("The Correct Answer is  " & WrongCorrectAnswer, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Dim CorrectChoice As String = Me.BindingContext(DataSet11, "Table1.Answer").Current
+                MessageBox.Show("The Correct Answer is  " & CorrectChoice, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 WrongAnswers = WrongAnswers + 1
                 TextBoxWrongAnswers.Text = WrongAnswers
             End If
 
             ' This is read before GeneralNextQuestion moves the current row. A question number
             ' outside the G prefixes below leaves every group box unchanged.
-            Dim BranchVariable As String = Me.BindingContext(DataSet11, "Table1.Question Number").Current
+            Dim QuestionNumber As String = Me.BindingContext(DataSet11, "Table1.Question Number").Current
 
-            If BranchVariable Like "G1A*" Then
+            If QuestionNumber Like "G1A*" Then
                 G1ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G1B*" Then
+            ElseIf QuestionNumber Like "G1B*" Then
                 G1BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G1C*" Then
+            ElseIf QuestionNumber Like "G1C*" Then
                 G1CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G1D*" Then
+            ElseIf QuestionNumber Like "G1D*" Then
                 G1DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G1E*" Then
+            ElseIf QuestionNumber Like "G1E*" Then
                 G1ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G2A*" Then
+            ElseIf QuestionNumber Like "G2A*" Then
                 G2ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G2B*" Then
+            ElseIf QuestionNumber Like "G2B*" Then
                 G2BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G2C*" Then
+            ElseIf QuestionNumber Like "G2C*" Then
                 G2CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G2D*" Then
+            ElseIf QuestionNumber Like "G2D*" Then
                 G2DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G2E*" Then
+            ElseIf QuestionNumber Like "G2E*" Then
                 G2ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G2F*" Then
+            ElseIf QuestionNumber Like "G2F*" Then
                 G2FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G3A*" Then
+            ElseIf QuestionNumber Like "G3A*" Then
                 G3ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G3B*" Then
+            ElseIf QuestionNumber Like "G3B*" Then
                 G3BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G3C*" Then
+            ElseIf QuestionNumber Like "G3C*" Then
                 G3CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G4A*" Then
+            ElseIf QuestionNumber Like "G4A*" Then
                 G4ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G4B*" Then
+            ElseIf QuestionNumber Like "G4B*" Then
                 G4BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G4C*" Then
+            ElseIf QuestionNumber Like "G4C*" Then
                 G4CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G4D*" Then
+            ElseIf QuestionNumber Like "G4D*" Then
                 G4DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G4E*" Then
+            ElseIf QuestionNumber Like "G4E*" Then
                 G4ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G5A*" Then
+            ElseIf QuestionNumber Like "G5A*" Then
                 G5ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G5B*" Then
+            ElseIf QuestionNumber Like "G5B*" Then
                 G5BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G5C*" Then
+            ElseIf QuestionNumber Like "G5C*" Then
                 G5CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G6A*" Then
+            ElseIf QuestionNumber Like "G6A*" Then
                 G6ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G6B*" Then
+            ElseIf QuestionNumber Like "G6B*" Then
                 G6BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G6C*" Then
+            ElseIf QuestionNumber Like "G6C*" Then
                 G6CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G7A*" Then
+            ElseIf QuestionNumber Like "G7A*" Then
                 G7ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G7B*" Then
+            ElseIf QuestionNumber Like "G7B*" Then
                 G7BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G8A*" Then
+            ElseIf QuestionNumber Like "G8A*" Then
                 G8ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G8B*" Then
+            ElseIf QuestionNumber Like "G8B*" Then
                 G8BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G9A*" Then
+            ElseIf QuestionNumber Like "G9A*" Then
                 G9ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G9B*" Then
+            ElseIf QuestionNumber Like "G9B*" Then
                 G9BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G9C*" Then
+            ElseIf QuestionNumber Like "G9C*" Then
                 G9CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G9D*" Then
+            ElseIf QuestionNumber Like "G9D*" Then
                 G9DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G0A*" Then
+            ElseIf QuestionNumber Like "G0A*" Then
                 G0ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
-            ElseIf BranchVariable Like "G0B*" Then
+            ElseIf QuestionNumber Like "G0B*" Then
                 G0BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
             End If
 

@@ -21,8 +21,8 @@ Partial Public Class Form1
             Else
                 ' The correct letter is only read on a wrong answer. It is shown before the wrong
                 ' count and its box are updated.
-                Dim CorR As String = BindingContext(DataSet11, "Table1.Answer").Current
-                MessageBox.Show("The Correct Answer is  " + CorR, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Dim CorrectChoice As String = BindingContext(DataSet11, "Table1.Answer").Current
+                MessageBox.Show("The Correct Answer is  " + CorrectChoice, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 WrongAnswers = WrongAnswers + 1
                 TextBoxWrongAnswers.Text = WrongAnswers
             End If
@@ -145,8 +145,8 @@ Partial Public Class Form1
                 CorrectAnswers += 1
                 TextBoxCorrectAnswers.Text = CorrectAnswers
             Else
-                Dim CorR As String = BindingContext(DataSet11, "Table1.Answer").Current
-                MessageBox.Show("The Correct Answer is  " + CorR, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Dim CorrectChoice As String = BindingContext(DataSet11, "Table1.Answer").Current
+                MessageBox.Show("The Correct Answer is  " + CorrectChoice, "Wrong Answer", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 WrongAnswers = WrongAnswers + 1
                 TextBoxWrongAnswers.Text = WrongAnswers
             End If
