@@ -45,7 +45,6 @@ Partial Public Class Form1
             ' CStr throws on a DBNull question number, and reading Current throws when the table
             ' has no current row. Either case ends in the empty Catch.
             Dim QNN As String = CStr(BindingContext(DataSet11, "Table1.Question Number").Current)
-            Dim ChapterSubSectionSectionQuestion As String = CStr(BindingContext(DataSet11, "Table1.ID").Current)
 
             ' Each test is a prefix match, and only the first one that matches runs, so at most
             ' one group text box is made visible. For example, "G2C05" shows only G2CTextBox. A

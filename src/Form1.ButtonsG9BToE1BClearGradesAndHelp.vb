@@ -525,9 +525,7 @@ Partial Public Class Form1
             Dim asm As Reflection.Assembly = Reflection.Assembly.GetExecutingAssembly
             ' The path is built from the assembly's own folder rather than the working directory,
             ' so the file is found wherever the program was started from.
-            Dim z As String = asm.Location
-            Dim path As String = z
-            path = IO.Path.GetDirectoryName(path)
+            Dim path As String = IO.Path.GetDirectoryName(asm.Location)
             Process.Start(path & "\CFR\" & fileName & ".htm")
         Catch
 
@@ -541,16 +539,16 @@ Partial Public Class Form1
     ''' Builds the schedule dialog in code each time the menu item is chosen.
     ''' </summary>
     Private Sub MenuItem20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem20.Click
-        Dim AboutHRLC As New Form
+        Dim ScheduleForm As New Form
         Dim Textbox1 As New TextBox
-        AboutHRLC.Text = "Question Pool Schedule"
-        AboutHRLC.HelpButton = False
-        AboutHRLC.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
-        AboutHRLC.MaximizeBox = False
-        AboutHRLC.MinimizeBox = False
-        AboutHRLC.StartPosition = FormStartPosition.CenterScreen
-        AboutHRLC.Size = New Size(500, 300)
-        AboutHRLC.Controls.Add(Textbox1)
+        ScheduleForm.Text = "Question Pool Schedule"
+        ScheduleForm.HelpButton = False
+        ScheduleForm.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
+        ScheduleForm.MaximizeBox = False
+        ScheduleForm.MinimizeBox = False
+        ScheduleForm.StartPosition = FormStartPosition.CenterScreen
+        ScheduleForm.Size = New Size(500, 300)
+        ScheduleForm.Controls.Add(Textbox1)
         ' The text is fixed in code, so changes to the pool counts or dates must be made here.
         Textbox1.Text = "Technician Class Question Pool, " & " Element 2" & Chr(13) & Chr(10) & Chr(13) & Chr(10) _
         & "There are 392 questions in this question pool. There are no graphics files required for this " _
@@ -589,8 +587,8 @@ Partial Public Class Form1
             CType(0, Byte))
         Textbox1.Size = New Size(480, 250)
         ' The dialog is modal, so the main form waits until it is closed.
-        AboutHRLC.ShowDialog()
-        AboutHRLC.Dispose()
+        ScheduleForm.ShowDialog()
+        ScheduleForm.Dispose()
         Textbox1.Font.Dispose()
     End Sub
 

@@ -575,38 +575,38 @@ Partial Public Class Form1
 			Dim appSettings As New System.Configuration.AppSettingsReader
 
 			'Get the point settings
-			Dim writePoint1 As String = CType(appSettings.GetValue("MenuItem34.Checked", GetType(String)), String)
-			Dim writePoint2 As String = CType(appSettings.GetValue("MenuItem33.Checked", GetType(String)), String)
-			Dim writePoint3 As String = CType(appSettings.GetValue("MenuItem16.Checked", GetType(String)), String)
-			Dim writePoint4 As String = CType(appSettings.GetValue("MenuItem5.Checked", GetType(String)), String)
-			Dim writePoint5 As String = CType(appSettings.GetValue("MenuItem11.Checked", GetType(String)), String)
-			Dim writePoint6 As String = CType(appSettings.GetValue("MenuItem13.Checked", GetType(String)), String)
-			Dim writePoint7 As String = CType(appSettings.GetValue("MenuItem21.Checked", GetType(String)), String)
-			Dim writePoint8 As String = CType(appSettings.GetValue("MenuItem22.Checked", GetType(String)), String)
-			Dim writePoint9 As String = CType(appSettings.GetValue("MenuItem23.Checked", GetType(String)), String)
+			Dim Size1Checked As String = CType(appSettings.GetValue("MenuItem34.Checked", GetType(String)), String)
+			Dim Size2Checked As String = CType(appSettings.GetValue("MenuItem33.Checked", GetType(String)), String)
+			Dim Size3Checked As String = CType(appSettings.GetValue("MenuItem16.Checked", GetType(String)), String)
+			Dim Size4Checked As String = CType(appSettings.GetValue("MenuItem5.Checked", GetType(String)), String)
+			Dim Size5Checked As String = CType(appSettings.GetValue("MenuItem11.Checked", GetType(String)), String)
+			Dim Size6Checked As String = CType(appSettings.GetValue("MenuItem13.Checked", GetType(String)), String)
+			Dim Size7Checked As String = CType(appSettings.GetValue("MenuItem21.Checked", GetType(String)), String)
+			Dim Size8Checked As String = CType(appSettings.GetValue("MenuItem22.Checked", GetType(String)), String)
+			Dim Size9Checked As String = CType(appSettings.GetValue("MenuItem23.Checked", GetType(String)), String)
 
 			'Get the actual screen width
 			Dim width As Integer = Screen.PrimaryScreen.WorkingArea.Width
 
 			' The checks run in order from Size1 to Size9, so if several keys are True the
 			' smallest-numbered one wins.
-			If CType(writePoint1, Boolean) Then
+			If CType(Size1Checked, Boolean) Then
 				SetSize(FontSize.Size1)
-			ElseIf CType(writePoint2, Boolean) Then
+			ElseIf CType(Size2Checked, Boolean) Then
 				SetSize(FontSize.Size2)
-			ElseIf CType(writePoint3, Boolean) Then
+			ElseIf CType(Size3Checked, Boolean) Then
 				SetSize(FontSize.Size3)
-			ElseIf CType(writePoint4, Boolean) Then
+			ElseIf CType(Size4Checked, Boolean) Then
 				SetSize(FontSize.Size4)
-			ElseIf CType(writePoint5, Boolean) Then
+			ElseIf CType(Size5Checked, Boolean) Then
 				SetSize(FontSize.Size5)
-			ElseIf CType(writePoint6, Boolean) Then
+			ElseIf CType(Size6Checked, Boolean) Then
 				SetSize(FontSize.Size6)
-			ElseIf CType(writePoint7, Boolean) Then
+			ElseIf CType(Size7Checked, Boolean) Then
 				SetSize(FontSize.Size7)
-			ElseIf CType(writePoint8, Boolean) Then
+			ElseIf CType(Size8Checked, Boolean) Then
 				SetSize(FontSize.Size8)
-			ElseIf CType(writePoint9, Boolean) Then
+			ElseIf CType(Size9Checked, Boolean) Then
 				SetSize(FontSize.Size9)
 
 			Else

@@ -17,17 +17,17 @@ Partial Public Class Form1
             ' The config file is looked for in the folder of the running assembly, not in the
             ' current working directory, so starting the program from a shortcut with another
             ' start-in folder still finds it.
-            Dim CalEXE As Reflection.Assembly = Reflection.Assembly.GetExecutingAssembly
-            Dim ApplicationPath As String = CalEXE.Location
-            Dim i As String = ApplicationPath
+            Dim ExecutingAssembly As Reflection.Assembly = Reflection.Assembly.GetExecutingAssembly
+            Dim ApplicationPath As String = ExecutingAssembly.Location
+            Dim ApplicationFolder As String
             ' GetDirectoryName returns the folder without a trailing separator, which is why a
             ' backslash is put in front of the file name below.
-            i = System.IO.Path.GetDirectoryName(ApplicationPath)
+            ApplicationFolder = System.IO.Path.GetDirectoryName(ApplicationPath)
 
             ' The file name is fixed in the code. If the executable is renamed, this path no
             ' longer matches, Load throws, and the Catch warns that nothing was saved before the
             ' program exits.
-            Dim f As New System.IO.FileInfo(i & "\Ham Radio License Complete.exe.config")
+            Dim f As New System.IO.FileInfo(ApplicationFolder & "\Ham Radio License Complete.exe.config")
             Dim x As New Xml.XmlDocument
             ' A missing or badly formed config file makes Load throw. The Catch then warns the
             ' user that the settings from this session are lost.

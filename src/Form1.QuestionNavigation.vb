@@ -178,15 +178,15 @@ Partial Public Class Form1
                 Dim thisAssembly As System.Reflection.Assembly
                 thisAssembly = System.Reflection.Assembly.GetExecutingAssembly()
                 Dim strPath As String = thisAssembly.Location
-                Dim strName As String
+                Dim strDir As String
                 ' This takes the folder of the running assembly, not the working directory, so the
                 ' pictures are found from any install location.
-                strName = IO.Path.GetDirectoryName(strPath)
+                strDir = IO.Path.GetDirectoryName(strPath)
 
                 ' For example, an Illustration value of Fig1 loads <install
                 ' folder>\Illustrations\Fig1.gif. The column holds the bare name, without folder
                 ' or extension.
-                TechnicianFigureBox.Image = Image.FromFile(IO.Path.Combine(strName, "Illustrations", currentillustration + ".gif"))
+                TechnicianFigureBox.Image = Image.FromFile(IO.Path.Combine(strDir, "Illustrations", currentillustration + ".gif"))
             End If
         Catch
             ' This catches any failure in the block, including a missing file, an unreadable image
@@ -227,10 +227,10 @@ Partial Public Class Form1
                 Dim thisAssembly As System.Reflection.Assembly
                 thisAssembly = System.Reflection.Assembly.GetExecutingAssembly()
                 Dim strPath As String = thisAssembly.Location
-                Dim strName As String
-                strName = IO.Path.GetDirectoryName(strPath)
+                Dim strDir As String
+                strDir = IO.Path.GetDirectoryName(strPath)
 
-                GeneralFigureBox.Image = Image.FromFile(IO.Path.Combine(strName, "Illustrations", currentillustration + ".gif"))
+                GeneralFigureBox.Image = Image.FromFile(IO.Path.Combine(strDir, "Illustrations", currentillustration + ".gif"))
             End If
         Catch
             Dim message As String
@@ -268,10 +268,10 @@ Partial Public Class Form1
                 Dim thisAssembly As System.Reflection.Assembly
                 thisAssembly = System.Reflection.Assembly.GetExecutingAssembly()
                 Dim strPath As String = thisAssembly.Location
-                Dim strName As String
-                strName = IO.Path.GetDirectoryName(strPath)
+                Dim strDir As String
+                strDir = IO.Path.GetDirectoryName(strPath)
 
-                ExtraFigureBox.Image = Image.FromFile(IO.Path.Combine(strName, "Illustrations", currentillustration + ".gif"))
+                ExtraFigureBox.Image = Image.FromFile(IO.Path.Combine(strDir, "Illustrations", currentillustration + ".gif"))
             End If
         Catch
             Dim message As String
@@ -295,10 +295,9 @@ Partial Public Class Form1
             ' CStr throws on a DBNull question number. The empty Catch then leaves the label and
             ' boxes unchanged.
             Dim CurrentNumber As String = CStr(Me.BindingContext(DataSet11, "Table1.Question Number").Current)
-            Dim CurrentID As String = CStr(Me.BindingContext(DataSet11, "Table1.ID").Current)
 
             LabelQuestionCounter.Text = _
-            CurrentNumber.ToString & _
+            CurrentNumber & _
             "    " & _
             "Question " & _
             QuestionsCounted.ToString & _

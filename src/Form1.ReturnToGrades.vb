@@ -306,7 +306,6 @@ Partial Public Class Form1
         Try
             objAssembly = System.Reflection.Assembly.GetExecutingAssembly
             strPath = objAssembly.Location
-            strDir = strPath
             ' Only the folder of the running assembly is kept, and the config file name is joined
             ' to it.
             strDir = System.IO.Path.GetDirectoryName(strPath)
