@@ -14,10 +14,6 @@ Partial Public Class Form1
     ' Locate Text Boxes
     '
     Private Sub TextBoxLocate()
-        Dim wkScreenXstr, wkScreenYstr As String
-        wkScreenXstr = Screen.PrimaryScreen.WorkingArea.Width
-        wkScreenYstr = Screen.PrimaryScreen.WorkingArea.Height
-
         Dim wkScreenXlocation, wkScreenYlocation As Integer
         ' The layout was set for a 1024 x 768 screen, so the design X of 190 is scaled by the
         ' ratio of the real working-area width to 1024. The division gives a Double, and assigning

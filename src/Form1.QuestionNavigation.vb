@@ -476,10 +476,8 @@ Partial Public Class Form1
             Dim QuestionsTotal As Integer = Me.BindingContext(DataSet11, "Table1").Count()
             Dim QuestionsCounted As Integer = Me.BindingContext(DataSet11, "Table1").Position() + 1
 
-            ' Comparing the two values as strings gives the same result as comparing them as
-            ' integers. With an empty table, Position is -1, so 0 equals 0 and the grades are
-            ' shown at once.
-            If QuestionsCounted.ToString = QuestionsTotal.ToString Then
+            ' With an empty table, Position is -1, so 0 equals 0 and the grades are shown at once.
+            If QuestionsCounted = QuestionsTotal Then
 
                 HideTechnicianTestPage()        'Hide unwanted labels and textboxes
                 SetProgramResolution()
@@ -518,7 +516,7 @@ Partial Public Class Form1
             Dim QuestionsTotal As Integer = Me.BindingContext(DataSet11, "Table1").Count()
             Dim QuestionsCounted As Integer = Me.BindingContext(DataSet11, "Table1").Position() + 1
 
-            If QuestionsCounted.ToString = QuestionsTotal.ToString Then
+            If QuestionsCounted = QuestionsTotal Then
 
                 HideGeneralTestPage()   'Hide unwanted labels and textboxes
 
@@ -557,7 +555,7 @@ Partial Public Class Form1
             Dim QuestionsTotal As Integer = Me.BindingContext(DataSet11, "Table1").Count()
             Dim QuestionsCounted As Integer = Me.BindingContext(DataSet11, "Table1").Position() + 1
 
-            If QuestionsCounted.ToString = QuestionsTotal.ToString Then
+            If QuestionsCounted = QuestionsTotal Then
 
                 HideExtraTestPage()         'Hide unwanted labels and textboxes
 
