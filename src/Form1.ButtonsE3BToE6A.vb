@@ -72,8 +72,7 @@ Partial Public Class Form1
     Private Sub E3CButton_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles E3CButton.MouseHover
         Try
             ' When the button is already yellow the colour is left as it is.
-            If E3CButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E3CButton.BackColor.Equals(Color.Yellow) Then
                 E3CButton.BackColor = Color.Yellow
             End If
             ' The button text is joined after two spaces; the MouseLeave handler restores the
@@ -126,8 +125,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E4AButton_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles E4AButton.MouseHover
         Try
-            If E4AButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E4AButton.BackColor.Equals(Color.Yellow) Then
                 E4AButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E4AButton.Text
@@ -177,8 +175,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E4BButton_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles E4BButton.MouseHover
         Try
-            If E4BButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E4BButton.BackColor.Equals(Color.Yellow) Then
                 E4BButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E4BButton.Text
@@ -227,8 +224,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E4CButton_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles E4CButton.MouseHover
         Try
-            If E4CButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E4CButton.BackColor.Equals(Color.Yellow) Then
                 E4CButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E4CButton.Text
@@ -277,8 +273,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E4DButton_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles E4DButton.MouseHover
         Try
-            If E4DButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E4DButton.BackColor.Equals(Color.Yellow) Then
                 E4DButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E4DButton.Text
@@ -327,8 +322,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E4EButton_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles E4EButton.MouseHover
         Try
-            If E4EButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E4EButton.BackColor.Equals(Color.Yellow) Then
                 E4EButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E4EButton.Text
@@ -377,8 +371,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E5AButton_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles E5AButton.MouseHover
         Try
-            If E5AButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E5AButton.BackColor.Equals(Color.Yellow) Then
                 E5AButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E5AButton.Text
@@ -427,8 +420,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E5BButton_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles E5BButton.MouseHover
         Try
-            If E5BButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E5BButton.BackColor.Equals(Color.Yellow) Then
                 E5BButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E5BButton.Text
@@ -477,8 +469,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E5CButton_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles E5CButton.MouseHover
         Try
-            If E5CButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E5CButton.BackColor.Equals(Color.Yellow) Then
                 E5CButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E5CButton.Text
@@ -527,8 +518,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E5DButton_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles E5DButton.MouseHover
         Try
-            If E5DButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E5DButton.BackColor.Equals(Color.Yellow) Then
                 E5DButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E5DButton.Text
@@ -578,8 +568,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E6AButton_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles E6AButton.MouseHover
         Try
-            If E6AButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E6AButton.BackColor.Equals(Color.Yellow) Then
                 E6AButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E6AButton.Text

@@ -70,10 +70,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub E6BButton_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E6BButton.MouseHover
         Try
-            ' The empty Then branch leaves an already-yellow button untouched and writes the
-            ' colour only when it differs.
-            If E6BButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            ' An already-yellow button is left untouched; the colour is written only when it
+            ' differs.
+            If Not E6BButton.BackColor.Equals(Color.Yellow) Then
                 E6BButton.BackColor = Color.Yellow
             End If
             ' The topic name comes from the button's own caption, so relabelling the button also
@@ -125,8 +124,7 @@ Partial Public Class Form1
 
     Private Sub E6CButton_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E6CButton.MouseHover
         Try
-            If E6CButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E6CButton.BackColor.Equals(Color.Yellow) Then
                 E6CButton.BackColor = Color.Yellow
             End If
             Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E6CButton.Text
@@ -174,8 +172,7 @@ Partial Public Class Form1
 
     Private Sub E6DButton_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E6DButton.MouseHover
         Try
-            If E6DButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E6DButton.BackColor.Equals(Color.Yellow) Then
                 E6DButton.BackColor = Color.Yellow
             End If
             Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E6DButton.Text
@@ -223,8 +220,7 @@ Partial Public Class Form1
 
     Private Sub E6EButton_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E6EButton.MouseHover
         Try
-            If E6EButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E6EButton.BackColor.Equals(Color.Yellow) Then
                 E6EButton.BackColor = Color.Yellow
             End If
             Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E6EButton.Text
@@ -272,8 +268,7 @@ Partial Public Class Form1
 
     Private Sub E6FButton_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E6FButton.MouseHover
         Try
-            If E6FButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E6FButton.BackColor.Equals(Color.Yellow) Then
                 E6FButton.BackColor = Color.Yellow
             End If
             Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E6FButton.Text
@@ -322,8 +317,7 @@ Partial Public Class Form1
 
     Private Sub E7AButton_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E7AButton.MouseHover
         Try
-            If E7AButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E7AButton.BackColor.Equals(Color.Yellow) Then
                 E7AButton.BackColor = Color.Yellow
             End If
             Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7AButton.Text
@@ -371,8 +365,7 @@ Partial Public Class Form1
 
     Private Sub E7BButton_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E7BButton.MouseHover
         Try
-            If E7BButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E7BButton.BackColor.Equals(Color.Yellow) Then
                 E7BButton.BackColor = Color.Yellow
             End If
             Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7BButton.Text
@@ -420,8 +413,7 @@ Partial Public Class Form1
 
     Private Sub E7CButton_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E7CButton.MouseHover
         Try
-            If E7CButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E7CButton.BackColor.Equals(Color.Yellow) Then
                 E7CButton.BackColor = Color.Yellow
             End If
             Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7CButton.Text
@@ -469,8 +461,7 @@ Partial Public Class Form1
 
     Private Sub E7DButton_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E7DButton.MouseHover
         Try
-            If E7DButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E7DButton.BackColor.Equals(Color.Yellow) Then
                 E7DButton.BackColor = Color.Yellow
             End If
             Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7DButton.Text
@@ -518,8 +509,7 @@ Partial Public Class Form1
 
     Private Sub E7EButton_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E7EButton.MouseHover
         Try
-            If E7EButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E7EButton.BackColor.Equals(Color.Yellow) Then
                 E7EButton.BackColor = Color.Yellow
             End If
             Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7EButton.Text
@@ -567,8 +557,7 @@ Partial Public Class Form1
 
     Private Sub E7FButton_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E7FButton.MouseHover
         Try
-            If E7FButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E7FButton.BackColor.Equals(Color.Yellow) Then
                 E7FButton.BackColor = Color.Yellow
             End If
             Text = "Ham Radio License Complete - Extra Section" & " - Sub-Element  " & E7FButton.Text

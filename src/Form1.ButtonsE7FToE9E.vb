@@ -70,8 +70,7 @@ Partial Public Class Form1
     Private Sub E7GButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E7GButton.MouseHover
         Try
             ' The colour is assigned only when the button is not already yellow.
-            If E7GButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E7GButton.BackColor.Equals(Color.Yellow) Then
                 E7GButton.BackColor = Color.Yellow
             End If
             ' There are two spaces between "Sub-Element" and the button text.
@@ -119,8 +118,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E7HButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E7HButton.MouseHover
         Try
-            If E7HButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E7HButton.BackColor.Equals(Color.Yellow) Then
                 E7HButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E7HButton.Text
@@ -165,8 +163,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E8AButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E8AButton.MouseHover
         Try
-            If E8AButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E8AButton.BackColor.Equals(Color.Yellow) Then
                 E8AButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8AButton.Text
@@ -211,8 +208,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E8BButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E8BButton.MouseHover
         Try
-            If E8BButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E8BButton.BackColor.Equals(Color.Yellow) Then
                 E8BButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8BButton.Text
@@ -256,8 +252,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E8CButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E8CButton.MouseHover
         Try
-            If E8CButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E8CButton.BackColor.Equals(Color.Yellow) Then
                 E8CButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8CButton.Text
@@ -301,8 +296,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E8DButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E8DButton.MouseHover
         Try
-            If E8DButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E8DButton.BackColor.Equals(Color.Yellow) Then
                 E8DButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E8DButton.Text
@@ -346,8 +340,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E9AButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E9AButton.MouseHover
         Try
-            If E9AButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E9AButton.BackColor.Equals(Color.Yellow) Then
                 E9AButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9AButton.Text
@@ -391,8 +384,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E9BButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E9BButton.MouseHover
         Try
-            If E9BButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E9BButton.BackColor.Equals(Color.Yellow) Then
                 E9BButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9BButton.Text
@@ -436,8 +428,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E9CButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E9CButton.MouseHover
         Try
-            If E9CButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E9CButton.BackColor.Equals(Color.Yellow) Then
                 E9CButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9CButton.Text
@@ -481,8 +472,7 @@ Partial Public Class Form1
     End Sub
     Private Sub E9DButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E9DButton.MouseHover
         Try
-            If E9DButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E9DButton.BackColor.Equals(Color.Yellow) Then
                 E9DButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9DButton.Text
@@ -531,8 +521,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub E9EButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E9EButton.MouseHover
         Try
-            If E9EButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not E9EButton.BackColor.Equals(Color.Yellow) Then
                 E9EButton.BackColor = Color.Yellow
             End If
             Me.Text = "Ham Radio License Complete - Extra Section - Sub-Element  " & E9EButton.Text

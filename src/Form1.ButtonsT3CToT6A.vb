@@ -69,10 +69,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub T3DButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles T3DButton.MouseHover
         Try
-            ' Both branches leave the button yellow. The assignment only runs when the button is
-            ' not yellow already.
-            If T3DButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            ' The assignment only runs when the button is not yellow already.
+            If Not T3DButton.BackColor.Equals(Color.Yellow) Then
                 T3DButton.BackColor = Color.Yellow
             End If
 
@@ -123,8 +121,7 @@ Partial Public Class Form1
 
     Private Sub T4AButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles T4AButton.MouseHover
         Try
-            If T4AButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not T4AButton.BackColor.Equals(Color.Yellow) Then
                 T4AButton.BackColor = Color.Yellow
             End If
 
@@ -170,8 +167,7 @@ Partial Public Class Form1
 
     Private Sub T4BButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles T4BButton.MouseHover
         Try
-            If T4BButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not T4BButton.BackColor.Equals(Color.Yellow) Then
                 T4BButton.BackColor = Color.Yellow
             End If
 
@@ -217,8 +213,7 @@ Partial Public Class Form1
 
     Private Sub T4CButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles T4CButton.MouseHover
         Try
-            If T4CButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not T4CButton.BackColor.Equals(Color.Yellow) Then
                 T4CButton.BackColor = Color.Yellow
             End If
 
@@ -264,8 +259,7 @@ Partial Public Class Form1
 
     Private Sub T4DButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles T4DButton.MouseHover
         Try
-            If T4DButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not T4DButton.BackColor.Equals(Color.Yellow) Then
                 T4DButton.BackColor = Color.Yellow
             End If
 
@@ -311,8 +305,7 @@ Partial Public Class Form1
 
     Private Sub T4EButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles T4EButton.MouseHover
         Try
-            If T4EButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not T4EButton.BackColor.Equals(Color.Yellow) Then
                 T4EButton.BackColor = Color.Yellow
             End If
 
@@ -358,8 +351,7 @@ Partial Public Class Form1
 
     Private Sub T5AButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles T5AButton.MouseHover
         Try
-            If T5AButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not T5AButton.BackColor.Equals(Color.Yellow) Then
                 T5AButton.BackColor = Color.Yellow
             End If
 
@@ -405,8 +397,7 @@ Partial Public Class Form1
 
     Private Sub T5BButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles T5BButton.MouseHover
         Try
-            If T5BButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not T5BButton.BackColor.Equals(Color.Yellow) Then
                 T5BButton.BackColor = Color.Yellow
             End If
 
@@ -452,8 +443,7 @@ Partial Public Class Form1
 
     Private Sub T5CButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles T5CButton.MouseHover
         Try
-            If T5CButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not T5CButton.BackColor.Equals(Color.Yellow) Then
                 T5CButton.BackColor = Color.Yellow
             End If
 
@@ -499,8 +489,7 @@ Partial Public Class Form1
 
     Private Sub T5DButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles T5DButton.MouseHover
         Try
-            If T5DButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not T5DButton.BackColor.Equals(Color.Yellow) Then
                 T5DButton.BackColor = Color.Yellow
             End If
 
@@ -546,8 +535,7 @@ Partial Public Class Form1
 
     Private Sub T6AButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles T6AButton.MouseHover
         Try
-            If T6AButton.BackColor.Equals(Color.Yellow) Then
-            Else
+            If Not T6AButton.BackColor.Equals(Color.Yellow) Then
                 T6AButton.BackColor = Color.Yellow
             End If
 
