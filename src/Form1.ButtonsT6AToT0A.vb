@@ -35,7 +35,7 @@ Partial Public Class Form1
         HideTechnicianGrades()
         ' BETWEEN includes both ends, so IDs 245 to 254 select 10 rows. Any change to the question
         ' table's numbering must keep these bounds in step with it.
-        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between " & 245 & " And " & 254 & ")"
+        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between 245 And 254)"
         ' Fill adds rows to whatever the dataset already holds, so clearing first stops questions
         ' from the previously opened sub-element from remaining in the set.
         DataSet11.Clear()
@@ -103,7 +103,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub T6CButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T6CButton.Click
         HideTechnicianGrades()
-        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between " & 255 & " And " & 265 & ")"
+        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between 255 And 265)"
         DataSet11.Clear()
         OleDbDataAdapter1.Fill(DataSet11)
         SetProgramResolution()
@@ -156,7 +156,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub T7AButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T7AButton.Click
         HideTechnicianGrades()
-        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between " & 266 & " And " & 276 & ")"
+        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between 266 And 276)"
         DataSet11.Clear()
         OleDbDataAdapter1.Fill(DataSet11)
         SetProgramResolution()
@@ -209,7 +209,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub T7BButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T7BButton.Click
         HideTechnicianGrades()
-        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between " & 277 & " And " & 287 & ")"
+        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between 277 And 287)"
         DataSet11.Clear()
         OleDbDataAdapter1.Fill(DataSet11)
         SetProgramResolution()
@@ -262,7 +262,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub T8AButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T8AButton.Click
         HideTechnicianGrades()
-        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between " & 288 & " And " & 299 & ")"
+        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between 288 And 299)"
         DataSet11.Clear()
         OleDbDataAdapter1.Fill(DataSet11)
         SetProgramResolution()
@@ -315,7 +315,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub T8BButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T8BButton.Click
         HideTechnicianGrades()
-        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between " & 300 & " And " & 310 & ")"
+        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between 300 And 310)"
         DataSet11.Clear()
         OleDbDataAdapter1.Fill(DataSet11)
         SetProgramResolution()
@@ -368,7 +368,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub T8CButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T8CButton.Click
         HideTechnicianGrades()
-        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between " & 311 & " And " & 321 & ")"
+        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between 311 And 321)"
         DataSet11.Clear()
         OleDbDataAdapter1.Fill(DataSet11)
         SetProgramResolution()
@@ -421,7 +421,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub T9AButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T9AButton.Click
         HideTechnicianGrades()
-        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between " & 322 & " And " & 333 & ")"
+        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between 322 And 333)"
         DataSet11.Clear()
         OleDbDataAdapter1.Fill(DataSet11)
         SetProgramResolution()
@@ -474,7 +474,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub T9BButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T9BButton.Click
         HideTechnicianGrades()
-        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between " & 334 & " And " & 344 & ")"
+        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between 334 And 344)"
         DataSet11.Clear()
         OleDbDataAdapter1.Fill(DataSet11)
         SetProgramResolution()
@@ -527,7 +527,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub T9CButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T9CButton.Click
         HideTechnicianGrades()
-        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between " & 345 & " And " & 356 & ")"
+        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between 345 And 356)"
         DataSet11.Clear()
         OleDbDataAdapter1.Fill(DataSet11)
         SetProgramResolution()
@@ -581,7 +581,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub T0AButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T0AButton.Click
         HideTechnicianGrades()
-        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between " & 357 & " And " & 369 & ")"
+        OleDbSelectCommand1.CommandText = "SELECT Table1.* From Table1 Where (ID Between 357 And 369)"
         DataSet11.Clear()
         OleDbDataAdapter1.Fill(DataSet11)
         SetProgramResolution()
