@@ -35,9 +35,9 @@ Public Class Splash
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
-        Dim NewSplash As New Form1()
+        Dim MainWindow As New Form1()
         Me.Hide()
-        NewSplash.ShowDialog()
+        MainWindow.ShowDialog()
         Me.Close()
     End Sub
 End Class
