@@ -55,7 +55,7 @@ Partial Public Class Form1
             ' Option Compare Binary. The three-character prefixes never overlap, so the order of
             ' the branches does not matter. A number that matches no prefix updates no group box
             ' but still advances.
-            If QuestionNumber Like ("E1A" & "*") Then
+            If QuestionNumber Like "E1A*" Then
 
                 ' Each group box gets the session-wide CorrectAnswers and TotalAnswers, not counts
                 ' kept per group. It holds the overall figures as they stood after the last answer
@@ -63,199 +63,199 @@ Partial Public Class Form1
                 ' 3).
                 E1ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E1B" & "*") Then
+            ElseIf QuestionNumber Like "E1B*" Then
 
                 E1BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E1C" & "*") Then
+            ElseIf QuestionNumber Like "E1C*" Then
 
                 E1CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E1D" & "*") Then
+            ElseIf QuestionNumber Like "E1D*" Then
 
                 E1DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E1E" & "*") Then
+            ElseIf QuestionNumber Like "E1E*" Then
 
                 E1ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E1F" & "*") Then
+            ElseIf QuestionNumber Like "E1F*" Then
 
                 E1FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E2A" & "*") Then
+            ElseIf QuestionNumber Like "E2A*" Then
 
                 E2ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E2B" & "*") Then
+            ElseIf QuestionNumber Like "E2B*" Then
 
                 E2BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E2C" & "*") Then
+            ElseIf QuestionNumber Like "E2C*" Then
 
                 E2CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E2D" & "*") Then
+            ElseIf QuestionNumber Like "E2D*" Then
 
                 E2DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E2E" & "*") Then
+            ElseIf QuestionNumber Like "E2E*" Then
 
                 E2ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E3A" & "*") Then
+            ElseIf QuestionNumber Like "E3A*" Then
 
                 E3ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E3B" & "*") Then
+            ElseIf QuestionNumber Like "E3B*" Then
 
                 E3BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E3C" & "*") Then
+            ElseIf QuestionNumber Like "E3C*" Then
 
                 E3CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E4A" & "*") Then
+            ElseIf QuestionNumber Like "E4A*" Then
 
                 E4ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E4B" & "*") Then
+            ElseIf QuestionNumber Like "E4B*" Then
 
                 E4BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E4C" & "*") Then
+            ElseIf QuestionNumber Like "E4C*" Then
 
                 E4CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E4D" & "*") Then
+            ElseIf QuestionNumber Like "E4D*" Then
 
                 E4DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E4E" & "*") Then
+            ElseIf QuestionNumber Like "E4E*" Then
 
                 E4ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E5A" & "*") Then
+            ElseIf QuestionNumber Like "E5A*" Then
 
                 E5ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E5B" & "*") Then
+            ElseIf QuestionNumber Like "E5B*" Then
 
                 E5BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E5C" & "*") Then
+            ElseIf QuestionNumber Like "E5C*" Then
 
                 E5CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E5D" & "*") Then
+            ElseIf QuestionNumber Like "E5D*" Then
 
                 E5DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E6A" & "*") Then
+            ElseIf QuestionNumber Like "E6A*" Then
 
                 E6ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E6B" & "*") Then
+            ElseIf QuestionNumber Like "E6B*" Then
 
                 E6BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E6C" & "*") Then
+            ElseIf QuestionNumber Like "E6C*" Then
 
                 E6CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E6D" & "*") Then
+            ElseIf QuestionNumber Like "E6D*" Then
 
                 E6DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E6E" & "*") Then
+            ElseIf QuestionNumber Like "E6E*" Then
 
                 E6ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E6F" & "*") Then
+            ElseIf QuestionNumber Like "E6F*" Then
 
                 E6FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E7A" & "*") Then
+            ElseIf QuestionNumber Like "E7A*" Then
 
                 E7ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E7B" & "*") Then
+            ElseIf QuestionNumber Like "E7B*" Then
 
                 E7BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E7C" & "*") Then
+            ElseIf QuestionNumber Like "E7C*" Then
 
                 E7CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E7D" & "*") Then
+            ElseIf QuestionNumber Like "E7D*" Then
 
                 E7DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E7E" & "*") Then
+            ElseIf QuestionNumber Like "E7E*" Then
 
                 E7ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E7F" & "*") Then
+            ElseIf QuestionNumber Like "E7F*" Then
 
                 E7FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E7G" & "*") Then
+            ElseIf QuestionNumber Like "E7G*" Then
 
                 E7GTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E7H" & "*") Then
+            ElseIf QuestionNumber Like "E7H*" Then
 
                 E7HTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E8A" & "*") Then
+            ElseIf QuestionNumber Like "E8A*" Then
 
                 E8ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E8B" & "*") Then
+            ElseIf QuestionNumber Like "E8B*" Then
 
                 E8BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E8C" & "*") Then
+            ElseIf QuestionNumber Like "E8C*" Then
 
                 E8CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E8D" & "*") Then
+            ElseIf QuestionNumber Like "E8D*" Then
 
                 E8DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E9A" & "*") Then
+            ElseIf QuestionNumber Like "E9A*" Then
 
                 E9ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E9B" & "*") Then
+            ElseIf QuestionNumber Like "E9B*" Then
 
                 E9BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E9C" & "*") Then
+            ElseIf QuestionNumber Like "E9C*" Then
 
                 E9CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E9D" & "*") Then
+            ElseIf QuestionNumber Like "E9D*" Then
 
                 E9DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E9E" & "*") Then
+            ElseIf QuestionNumber Like "E9E*" Then
 
                 E9ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E9F" & "*") Then
+            ElseIf QuestionNumber Like "E9F*" Then
 
                 E9FTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E9G" & "*") Then
+            ElseIf QuestionNumber Like "E9G*" Then
 
                 E9GTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E9H" & "*") Then
+            ElseIf QuestionNumber Like "E9H*" Then
 
                 E9HTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("E0A" & "*") Then
+            ElseIf QuestionNumber Like "E0A*" Then
 
                 E0ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
@@ -334,145 +334,145 @@ Partial Public Class Form1
 
             ' The T prefixes are distinct, so at most one branch runs. An unmatched number skips
             ' the score update but still advances.
-            If QuestionNumber Like ("T1A" & "*") Then
+            If QuestionNumber Like "T1A*" Then
 
                 ' This passes the overall running counts, the same values every T group box
                 ' receives, and not a tally kept for that group.
                 T1ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T1B" & "*") Then
+            ElseIf QuestionNumber Like "T1B*" Then
 
                 T1BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T1C" & "*") Then
+            ElseIf QuestionNumber Like "T1C*" Then
 
                 T1CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T1D" & "*") Then
+            ElseIf QuestionNumber Like "T1D*" Then
 
                 T1DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T2A" & "*") Then
+            ElseIf QuestionNumber Like "T2A*" Then
 
                 T2ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T2B" & "*") Then
+            ElseIf QuestionNumber Like "T2B*" Then
 
                 T2BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T2C" & "*") Then
+            ElseIf QuestionNumber Like "T2C*" Then
 
                 T2CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T2D" & "*") Then
+            ElseIf QuestionNumber Like "T2D*" Then
 
                 T2DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T3A" & "*") Then
+            ElseIf QuestionNumber Like "T3A*" Then
 
                 T3ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T3B" & "*") Then
+            ElseIf QuestionNumber Like "T3B*" Then
 
                 T3BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T3C" & "*") Then
+            ElseIf QuestionNumber Like "T3C*" Then
 
                 T3CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T3D" & "*") Then
+            ElseIf QuestionNumber Like "T3D*" Then
 
                 T3DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T4A" & "*") Then
+            ElseIf QuestionNumber Like "T4A*" Then
 
                 T4ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T4B" & "*") Then
+            ElseIf QuestionNumber Like "T4B*" Then
 
                 T4BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T4C" & "*") Then
+            ElseIf QuestionNumber Like "T4C*" Then
 
                 T4CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T4D" & "*") Then
+            ElseIf QuestionNumber Like "T4D*" Then
 
                 T4DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T4E" & "*") Then
+            ElseIf QuestionNumber Like "T4E*" Then
 
                 T4ETextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T5A" & "*") Then
+            ElseIf QuestionNumber Like "T5A*" Then
 
                 T5ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T5B" & "*") Then
+            ElseIf QuestionNumber Like "T5B*" Then
 
                 T5BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T5C" & "*") Then
+            ElseIf QuestionNumber Like "T5C*" Then
 
                 T5CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T5D" & "*") Then
+            ElseIf QuestionNumber Like "T5D*" Then
 
                 T5DTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T6A" & "*") Then
+            ElseIf QuestionNumber Like "T6A*" Then
 
                 T6ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T6B" & "*") Then
+            ElseIf QuestionNumber Like "T6B*" Then
 
                 T6BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T6C" & "*") Then
+            ElseIf QuestionNumber Like "T6C*" Then
 
                 T6CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T7A" & "*") Then
+            ElseIf QuestionNumber Like "T7A*" Then
 
                 T7ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T7B" & "*") Then
+            ElseIf QuestionNumber Like "T7B*" Then
 
                 T7BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T8A" & "*") Then
+            ElseIf QuestionNumber Like "T8A*" Then
 
                 T8ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T8B" & "*") Then
+            ElseIf QuestionNumber Like "T8B*" Then
 
                 T8BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T8C" & "*") Then
+            ElseIf QuestionNumber Like "T8C*" Then
 
                 T8CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T9A" & "*") Then
+            ElseIf QuestionNumber Like "T9A*" Then
 
                 T9ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T9B" & "*") Then
+            ElseIf QuestionNumber Like "T9B*" Then
 
                 T9BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T9C" & "*") Then
+            ElseIf QuestionNumber Like "T9C*" Then
 
                 T9CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T0A" & "*") Then
+            ElseIf QuestionNumber Like "T0A*" Then
 
                 T0ATextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T0B" & "*") Then
+            ElseIf QuestionNumber Like "T0B*" Then
 
                 T0BTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
-            ElseIf QuestionNumber Like ("T0C" & "*") Then
+            ElseIf QuestionNumber Like "T0C*" Then
 
                 T0CTextBox.Text = HitRate(CorrectAnswers, TotalAnswers)
 
