@@ -44,324 +44,324 @@ Partial Public Class Form1
 
             ' CStr throws on a DBNull question number, and reading Current throws when the table
             ' has no current row. Either case ends in the empty Catch.
-            Dim QNN As String = CStr(BindingContext(DataSet11, "Table1.Question Number").Current)
+            Dim QuestionNumber As String = CStr(BindingContext(DataSet11, "Table1.Question Number").Current)
 
             ' Each test is a prefix match, and only the first one that matches runs, so at most
             ' one group text box is made visible. For example, "G2C05" shows only G2CTextBox. A
             ' number with no listed prefix shows none, but the page is still chosen below.
-            If QNN Like "T1A*" Then
+            If QuestionNumber Like "T1A*" Then
                 T1ATextBox.Visible = True
-            ElseIf QNN Like "T1B*" Then
+            ElseIf QuestionNumber Like "T1B*" Then
                 T1BTextBox.Visible = True
-            ElseIf QNN Like "T1C*" Then
+            ElseIf QuestionNumber Like "T1C*" Then
                 T1CTextBox.Visible = True
-            ElseIf QNN Like "T1D*" Then
+            ElseIf QuestionNumber Like "T1D*" Then
                 T1DTextBox.Visible = True
 
-            ElseIf QNN Like "T2A*" Then
+            ElseIf QuestionNumber Like "T2A*" Then
                 T2ATextBox.Visible = True
-            ElseIf QNN Like "T2B*" Then
+            ElseIf QuestionNumber Like "T2B*" Then
                 T2BTextBox.Visible = True
-            ElseIf QNN Like "T2C*" Then
+            ElseIf QuestionNumber Like "T2C*" Then
                 T2CTextBox.Visible = True
-            ElseIf QNN Like "T2D*" Then
+            ElseIf QuestionNumber Like "T2D*" Then
                 T2DTextBox.Visible = True
 
 
-            ElseIf QNN Like "T3A*" Then
+            ElseIf QuestionNumber Like "T3A*" Then
                 T3ATextBox.Visible = True
-            ElseIf QNN Like "T3B*" Then
+            ElseIf QuestionNumber Like "T3B*" Then
                 T3BTextBox.Visible = True
-            ElseIf QNN Like "T3C*" Then
+            ElseIf QuestionNumber Like "T3C*" Then
                 T3CTextBox.Visible = True
-            ElseIf QNN Like "T3D*" Then
+            ElseIf QuestionNumber Like "T3D*" Then
                 T3DTextBox.Visible = True
 
 
-            ElseIf QNN Like "T4A*" Then
+            ElseIf QuestionNumber Like "T4A*" Then
                 T4ATextBox.Visible = True
-            ElseIf QNN Like "T4B*" Then
+            ElseIf QuestionNumber Like "T4B*" Then
                 T4BTextBox.Visible = True
-            ElseIf QNN Like "T4C*" Then
+            ElseIf QuestionNumber Like "T4C*" Then
                 T4CTextBox.Visible = True
-            ElseIf QNN Like "T4D*" Then
+            ElseIf QuestionNumber Like "T4D*" Then
                 T4DTextBox.Visible = True
-            ElseIf QNN Like "T4E*" Then
+            ElseIf QuestionNumber Like "T4E*" Then
                 T4ETextBox.Visible = True
 
 
-            ElseIf QNN Like "T5A*" Then
+            ElseIf QuestionNumber Like "T5A*" Then
                 T5ATextBox.Visible = True
-            ElseIf QNN Like "T5B*" Then
+            ElseIf QuestionNumber Like "T5B*" Then
                 T5BTextBox.Visible = True
-            ElseIf QNN Like "T5C*" Then
+            ElseIf QuestionNumber Like "T5C*" Then
                 T5CTextBox.Visible = True
-            ElseIf QNN Like "T5D*" Then
+            ElseIf QuestionNumber Like "T5D*" Then
                 T5DTextBox.Visible = True
 
 
-            ElseIf QNN Like "T6A*" Then
+            ElseIf QuestionNumber Like "T6A*" Then
                 T6ATextBox.Visible = True
-            ElseIf QNN Like "T6B*" Then
+            ElseIf QuestionNumber Like "T6B*" Then
                 T6BTextBox.Visible = True
-            ElseIf QNN Like "T6C*" Then
+            ElseIf QuestionNumber Like "T6C*" Then
                 T6CTextBox.Visible = True
 
 
-            ElseIf QNN Like "T7A*" Then
+            ElseIf QuestionNumber Like "T7A*" Then
                 T7ATextBox.Visible = True
-            ElseIf QNN Like "T7B*" Then
+            ElseIf QuestionNumber Like "T7B*" Then
                 T7BTextBox.Visible = True
 
 
-            ElseIf QNN Like "T8A*" Then
+            ElseIf QuestionNumber Like "T8A*" Then
                 T8ATextBox.Visible = True
-            ElseIf QNN Like "T8B*" Then
+            ElseIf QuestionNumber Like "T8B*" Then
                 T8BTextBox.Visible = True
-            ElseIf QNN Like "T8C*" Then
+            ElseIf QuestionNumber Like "T8C*" Then
                 T8CTextBox.Visible = True
 
-            ElseIf QNN Like "T9A*" Then
+            ElseIf QuestionNumber Like "T9A*" Then
                 T9ATextBox.Visible = True
-            ElseIf QNN Like "T9B*" Then
+            ElseIf QuestionNumber Like "T9B*" Then
                 T9BTextBox.Visible = True
-            ElseIf QNN Like "T9C*" Then
+            ElseIf QuestionNumber Like "T9C*" Then
                 T9CTextBox.Visible = True
 
 
-            ElseIf QNN Like "T0A*" Then
+            ElseIf QuestionNumber Like "T0A*" Then
                 T0ATextBox.Visible = True
-            ElseIf QNN Like "T0B*" Then
+            ElseIf QuestionNumber Like "T0B*" Then
                 T0BTextBox.Visible = True
-            ElseIf QNN Like "T0C*" Then
+            ElseIf QuestionNumber Like "T0C*" Then
                 T0CTextBox.Visible = True
 
 
-            ElseIf QNN Like "G1A*" Then
+            ElseIf QuestionNumber Like "G1A*" Then
                 G1ATextBox.Visible = True
-            ElseIf QNN Like "G1B*" Then
+            ElseIf QuestionNumber Like "G1B*" Then
                 G1BTextBox.Visible = True
-            ElseIf QNN Like "G1C*" Then
+            ElseIf QuestionNumber Like "G1C*" Then
                 G1CTextBox.Visible = True
-            ElseIf QNN Like "G1D*" Then
+            ElseIf QuestionNumber Like "G1D*" Then
                 G1DTextBox.Visible = True
-            ElseIf QNN Like "G1E*" Then
+            ElseIf QuestionNumber Like "G1E*" Then
                 G1ETextBox.Visible = True
 
 
-            ElseIf QNN Like "G2A*" Then
+            ElseIf QuestionNumber Like "G2A*" Then
                 G2ATextBox.Visible = True
-            ElseIf QNN Like "G2B*" Then
+            ElseIf QuestionNumber Like "G2B*" Then
                 G2BTextBox.Visible = True
-            ElseIf QNN Like "G2C*" Then
+            ElseIf QuestionNumber Like "G2C*" Then
                 G2CTextBox.Visible = True
-            ElseIf QNN Like "G2D*" Then
+            ElseIf QuestionNumber Like "G2D*" Then
                 G2DTextBox.Visible = True
-            ElseIf QNN Like "G2E*" Then
+            ElseIf QuestionNumber Like "G2E*" Then
                 G2ETextBox.Visible = True
-            ElseIf QNN Like "G2F*" Then
+            ElseIf QuestionNumber Like "G2F*" Then
                 G2FTextBox.Visible = True
 
 
-            ElseIf QNN Like "G3A*" Then
+            ElseIf QuestionNumber Like "G3A*" Then
                 G3ATextBox.Visible = True
-            ElseIf QNN Like "G3B*" Then
+            ElseIf QuestionNumber Like "G3B*" Then
                 G3BTextBox.Visible = True
-            ElseIf QNN Like "G3C*" Then
+            ElseIf QuestionNumber Like "G3C*" Then
                 G3CTextBox.Visible = True
 
 
-            ElseIf QNN Like "G4A*" Then
+            ElseIf QuestionNumber Like "G4A*" Then
                 G4ATextBox.Visible = True
-            ElseIf QNN Like "G4B*" Then
+            ElseIf QuestionNumber Like "G4B*" Then
                 G4BTextBox.Visible = True
-            ElseIf QNN Like "G4C*" Then
+            ElseIf QuestionNumber Like "G4C*" Then
                 G4CTextBox.Visible = True
-            ElseIf QNN Like "G4D*" Then
+            ElseIf QuestionNumber Like "G4D*" Then
                 G4DTextBox.Visible = True
-            ElseIf QNN Like "G4E*" Then
+            ElseIf QuestionNumber Like "G4E*" Then
                 G4ETextBox.Visible = True
 
 
-            ElseIf QNN Like "G5A*" Then
+            ElseIf QuestionNumber Like "G5A*" Then
                 G5ATextBox.Visible = True
-            ElseIf QNN Like "G5B*" Then
+            ElseIf QuestionNumber Like "G5B*" Then
                 G5BTextBox.Visible = True
-            ElseIf QNN Like "G5C*" Then
+            ElseIf QuestionNumber Like "G5C*" Then
                 G5CTextBox.Visible = True
 
 
-            ElseIf QNN Like "G6A*" Then
+            ElseIf QuestionNumber Like "G6A*" Then
                 G6ATextBox.Visible = True
-            ElseIf QNN Like "G6B*" Then
+            ElseIf QuestionNumber Like "G6B*" Then
                 G6BTextBox.Visible = True
-            ElseIf QNN Like "G6C*" Then
+            ElseIf QuestionNumber Like "G6C*" Then
                 G6CTextBox.Visible = True
 
 
-            ElseIf QNN Like "G7A*" Then
+            ElseIf QuestionNumber Like "G7A*" Then
                 G7ATextBox.Visible = True
-            ElseIf QNN Like "G7B*" Then
+            ElseIf QuestionNumber Like "G7B*" Then
                 G7BTextBox.Visible = True
 
 
-            ElseIf QNN Like "G8A*" Then
+            ElseIf QuestionNumber Like "G8A*" Then
                 G8ATextBox.Visible = True
-            ElseIf QNN Like "G8B*" Then
+            ElseIf QuestionNumber Like "G8B*" Then
                 G8BTextBox.Visible = True
 
 
-            ElseIf QNN Like "G9A*" Then
+            ElseIf QuestionNumber Like "G9A*" Then
                 G9ATextBox.Visible = True
-            ElseIf QNN Like "G9B*" Then
+            ElseIf QuestionNumber Like "G9B*" Then
                 G9BTextBox.Visible = True
-            ElseIf QNN Like "G9C*" Then
+            ElseIf QuestionNumber Like "G9C*" Then
                 G9CTextBox.Visible = True
-            ElseIf QNN Like "G9D*" Then
+            ElseIf QuestionNumber Like "G9D*" Then
                 G9DTextBox.Visible = True
 
 
-            ElseIf QNN Like "G0A*" Then
+            ElseIf QuestionNumber Like "G0A*" Then
                 G0ATextBox.Visible = True
-            ElseIf QNN Like "G0B*" Then
+            ElseIf QuestionNumber Like "G0B*" Then
                 G0BTextBox.Visible = True
 
                 '*************************************************************
 
-            ElseIf QNN Like "E1A*" Then
+            ElseIf QuestionNumber Like "E1A*" Then
                 E1ATextBox.Visible = True
-            ElseIf QNN Like "E1B*" Then
+            ElseIf QuestionNumber Like "E1B*" Then
                 E1BTextBox.Visible = True
-            ElseIf QNN Like "E1C*" Then
+            ElseIf QuestionNumber Like "E1C*" Then
                 E1CTextBox.Visible = True
-            ElseIf QNN Like "E1D*" Then
+            ElseIf QuestionNumber Like "E1D*" Then
                 E1DTextBox.Visible = True
-            ElseIf QNN Like "E1E*" Then
+            ElseIf QuestionNumber Like "E1E*" Then
                 E1ETextBox.Visible = True
-            ElseIf QNN Like "E1F*" Then
+            ElseIf QuestionNumber Like "E1F*" Then
                 E1FTextBox.Visible = True
 
 
-            ElseIf QNN Like "E2A*" Then
+            ElseIf QuestionNumber Like "E2A*" Then
                 E2ATextBox.Visible = True
-            ElseIf QNN Like "E2B*" Then
+            ElseIf QuestionNumber Like "E2B*" Then
                 E2BTextBox.Visible = True
-            ElseIf QNN Like "E2C*" Then
+            ElseIf QuestionNumber Like "E2C*" Then
                 E2CTextBox.Visible = True
-            ElseIf QNN Like "E2D*" Then
+            ElseIf QuestionNumber Like "E2D*" Then
                 E2DTextBox.Visible = True
-            ElseIf QNN Like "E2E*" Then
+            ElseIf QuestionNumber Like "E2E*" Then
                 E2ETextBox.Visible = True
 
 
-            ElseIf QNN Like "E3A*" Then
+            ElseIf QuestionNumber Like "E3A*" Then
                 E3ATextBox.Visible = True
-            ElseIf QNN Like "E3B*" Then
+            ElseIf QuestionNumber Like "E3B*" Then
                 E3BTextBox.Visible = True
-            ElseIf QNN Like "E3C*" Then
+            ElseIf QuestionNumber Like "E3C*" Then
                 E3CTextBox.Visible = True
 
 
-            ElseIf QNN Like "E4A*" Then
+            ElseIf QuestionNumber Like "E4A*" Then
                 E4ATextBox.Visible = True
-            ElseIf QNN Like "E4B*" Then
+            ElseIf QuestionNumber Like "E4B*" Then
                 E4BTextBox.Visible = True
-            ElseIf QNN Like "E4C*" Then
+            ElseIf QuestionNumber Like "E4C*" Then
                 E4CTextBox.Visible = True
-            ElseIf QNN Like "E4D*" Then
+            ElseIf QuestionNumber Like "E4D*" Then
                 E4DTextBox.Visible = True
-            ElseIf QNN Like "E4E*" Then
+            ElseIf QuestionNumber Like "E4E*" Then
                 E4ETextBox.Visible = True
 
 
-            ElseIf QNN Like "E5A*" Then
+            ElseIf QuestionNumber Like "E5A*" Then
                 E5ATextBox.Visible = True
-            ElseIf QNN Like "E5B*" Then
+            ElseIf QuestionNumber Like "E5B*" Then
                 E5BTextBox.Visible = True
-            ElseIf QNN Like "E5C*" Then
+            ElseIf QuestionNumber Like "E5C*" Then
                 E5CTextBox.Visible = True
-            ElseIf QNN Like "E5D*" Then
+            ElseIf QuestionNumber Like "E5D*" Then
                 E5DTextBox.Visible = True
 
 
-            ElseIf QNN Like "E6A*" Then
+            ElseIf QuestionNumber Like "E6A*" Then
                 E6ATextBox.Visible = True
-            ElseIf QNN Like "E6B*" Then
+            ElseIf QuestionNumber Like "E6B*" Then
                 E6BTextBox.Visible = True
-            ElseIf QNN Like "E6C*" Then
+            ElseIf QuestionNumber Like "E6C*" Then
                 E6CTextBox.Visible = True
-            ElseIf QNN Like "E6D*" Then
+            ElseIf QuestionNumber Like "E6D*" Then
                 E6DTextBox.Visible = True
-            ElseIf QNN Like "E6E*" Then
+            ElseIf QuestionNumber Like "E6E*" Then
                 E6ETextBox.Visible = True
-            ElseIf QNN Like "E6F*" Then
+            ElseIf QuestionNumber Like "E6F*" Then
                 E6FTextBox.Visible = True
 
-            ElseIf QNN Like "E7A*" Then
+            ElseIf QuestionNumber Like "E7A*" Then
                 E7ATextBox.Visible = True
-            ElseIf QNN Like "E7B*" Then
+            ElseIf QuestionNumber Like "E7B*" Then
                 E7BTextBox.Visible = True
-            ElseIf QNN Like "E7C*" Then
+            ElseIf QuestionNumber Like "E7C*" Then
                 E7CTextBox.Visible = True
-            ElseIf QNN Like "E7D*" Then
+            ElseIf QuestionNumber Like "E7D*" Then
                 E7DTextBox.Visible = True
-            ElseIf QNN Like "E7E*" Then
+            ElseIf QuestionNumber Like "E7E*" Then
                 E7ETextBox.Visible = True
-            ElseIf QNN Like "E7F*" Then
+            ElseIf QuestionNumber Like "E7F*" Then
                 E7FTextBox.Visible = True
-            ElseIf QNN Like "E7G*" Then
+            ElseIf QuestionNumber Like "E7G*" Then
                 E7GTextBox.Visible = True
-            ElseIf QNN Like "E7H*" Then
+            ElseIf QuestionNumber Like "E7H*" Then
                 E7HTextBox.Visible = True
 
-            ElseIf QNN Like "E8A*" Then
+            ElseIf QuestionNumber Like "E8A*" Then
                 E8ATextBox.Visible = True
-            ElseIf QNN Like "E8B*" Then
+            ElseIf QuestionNumber Like "E8B*" Then
                 E8BTextBox.Visible = True
-            ElseIf QNN Like "E8C*" Then
+            ElseIf QuestionNumber Like "E8C*" Then
                 E8CTextBox.Visible = True
-            ElseIf QNN Like "E8D*" Then
+            ElseIf QuestionNumber Like "E8D*" Then
                 E8DTextBox.Visible = True
 
 
-            ElseIf QNN Like "E9A*" Then
+            ElseIf QuestionNumber Like "E9A*" Then
                 E9ATextBox.Visible = True
-            ElseIf QNN Like "E9B*" Then
+            ElseIf QuestionNumber Like "E9B*" Then
                 E9BTextBox.Visible = True
-            ElseIf QNN Like "E9C*" Then
+            ElseIf QuestionNumber Like "E9C*" Then
                 E9CTextBox.Visible = True
-            ElseIf QNN Like "E9D*" Then
+            ElseIf QuestionNumber Like "E9D*" Then
                 E9DTextBox.Visible = True
-            ElseIf QNN Like "E9E*" Then
+            ElseIf QuestionNumber Like "E9E*" Then
                 E9ETextBox.Visible = True
-            ElseIf QNN Like "E9F*" Then
+            ElseIf QuestionNumber Like "E9F*" Then
                 E9FTextBox.Visible = True
-            ElseIf QNN Like "E9G*" Then
+            ElseIf QuestionNumber Like "E9G*" Then
                 E9GTextBox.Visible = True
-            ElseIf QNN Like "E9H*" Then
+            ElseIf QuestionNumber Like "E9H*" Then
                 E9HTextBox.Visible = True
 
                 '*************************************************************
 
-            ElseIf QNN Like "E0A*" Then
+            ElseIf QuestionNumber Like "E0A*" Then
                 E0ATextBox.Visible = True
             End If
 
             ' In Like, "*" matches zero or more characters, so "T***" is the same as "T*". It
             ' matches any number starting with T, including "T" alone. The level page is chosen
             ' from the first letter only, independent of the section match above.
-            If Qnn Like "T***" Then
+            If QuestionNumber Like "T***" Then
 
                 ' The page is shown before its current text boxes are set. The same order is kept
                 ' for all three levels.
                 ShowTechnicianTestPage()
                 TechnicianCurrentTextBoxes()
 
-            ElseIf Qnn Like "G***" Then
+            ElseIf QuestionNumber Like "G***" Then
                 ShowGeneralTestPage()
                 GeneralCurrentTextBoxes()
 
-            ElseIf Qnn Like "E***" Then
+            ElseIf QuestionNumber Like "E***" Then
                 ShowExtraTestPage()
                 ExtraCurrentTextBoxes()
 
